@@ -55,15 +55,15 @@ namespace Bradaza.Common
 				InfoArg.ID = (Bradaza.Common.EnumDef.ArgumentType) Microsoft.VisualBasic.CompilerServices.
 					Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEgAbwB1AHMAZQA=")));
 				InfoArg.Name = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("")));
+					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
 				InfoArg.ArgumentExt = Microsoft.VisualBasic.CompilerServices.Conversions.
 					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("QQByAGcAdQBtAGUAbgB0AEUAeAB0AA==")));
 				InfoArg.Description = Microsoft.VisualBasic.CompilerServices.Conversions.
 					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
 				InfoArg.Colore = System.Drawing.Color.FromArgb(Microsoft.
-					VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode(""))));
+					VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
 				InfoArg.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("")));
+					ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
 
 				functionReturnValue.Add(InfoArg.ID, InfoArg);
 			}

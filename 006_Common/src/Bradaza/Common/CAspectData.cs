@@ -185,7 +185,7 @@ namespace Bradaza.Common
 			{
 				Bradaza.Common.EnumDef.Planet PL1, PL2;
 				//'Ricostruisco i pianeti per poterli mettere nell'ordine astronomico
-				if((int) Pianeta1.ID > (int) Pianeta2.ID)
+				if((int) Pianeta1.ID < (int) Pianeta2.ID)
 				{
 					PL1 = Pianeta1.ID;
 					PL2 = Pianeta2.ID;
@@ -197,7 +197,7 @@ namespace Bradaza.Common
 				}
 
 				//'L'elenco partirà col Sole (per poter avere degli esempi)
-				switch(Pianeta1.ID)
+				switch(PL1)
 				{
 					//' --- Questo dovrebbe andare sempre bene; se manca un evento è ok (ma non MIN PRIORITY) ---
 					case Bradaza.Common.EnumDef.Planet.Sole:

@@ -34,15 +34,15 @@ namespace Bradaza.Common
                 pi.ID = (Aspects)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEEAcwBwAGUAYwB0AA==")));
                 pi.Name = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
                 pi.Description = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
-                pi.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("")));
+                pi.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("QgBvAHIAbgBUAG8AbABsAGUAcgBhAG4AYwBlAA==")));
                 pi.DailyTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("RABhAGkAbAB5AFQAbwBsAGwAZQByAGEAbgBjAGUA")));
-                pi.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("")));
-                pi.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("")));
+                pi.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RABlAGcAcgBlAGUAcwA=")));
+                pi.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("UABvAHcAZQByAA==")));
                 pi.Effetto = (Effetto)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RQBmAGYAZQB0AHQAbwA=")));
-                pi.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode(""))));
-                pi.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("")));
-                pi.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("")));
-                pi.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("")));
+                pi.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
+                pi.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("UwB5AG0AYgBvAGwA")));
+                pi.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("RABlAGYAYQB1AGwAdABWAGkAcwBpAGIAbABlAA==")));
+                pi.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
                 functionReturnValue.Add(pi.ID, pi);
             }
             ad.Close();
