@@ -46,7 +46,7 @@ namespace Bradaza.Common
 		/// </summary>
 		public CHoroscope(CEnvironment env, CPerson person) : this(env)
 		{
-			throw new System.NotImplementedException();
+			Natale(person, false);
 		}
 
 		/// <summary>
@@ -54,7 +54,13 @@ namespace Bradaza.Common
 		/// </summary>
 		public CHoroscope(CEnvironment env, CPerson person, CDatiOroscopo giorno) : this(env)
 		{
-			throw new System.NotImplementedException();
+			Mode = TipoOroscopo.TransitoNatale;
+			Persona = person;
+			Houses = new Dictionary<int, CHouseData>();
+			CalcOroscopo(person.Nascita, new Dictionary<Planet, CPlanetData>(), Houses, true);
+			Planets = new Dictionary<Planet, CPlanetData>();
+			CalcOroscopo(giorno, Planets, Houses, false);
+			Aspects = CAspectData.LoadAll(ref Planets, ref Env, Tolleranza.Giornaliera, ref Houses);
 		}
 
 		/// <summary>
@@ -62,7 +68,16 @@ namespace Bradaza.Common
 		/// </summary>
 		public CHoroscope(CEnvironment env, CPerson person, CPerson person2) : this(env)
 		{
-			throw new System.NotImplementedException();
+			Mode = TipoOroscopo.Sinastia;
+			Persona = person;
+			Persona2 = person2;
+			Planets = new Dictionary<Planet, CPlanetData>();
+			Houses = new Dictionary<int, CHouseData>();
+			CalcOroscopo(person.Nascita, Planets, Houses, true);
+			Planets2 = new Dictionary<Planet, CPlanetData>();
+			Houses2 = new Dictionary<int, CHouseData>();
+			CalcOroscopo(person2.Nascita, Planets2, Houses2, true);
+			Aspects = CAspectData.LoadAll(ref Planets, ref Planets2, ref Env, Tolleranza.Born, ref Houses);
 		}
 
 		/// <summary>
@@ -70,7 +85,17 @@ namespace Bradaza.Common
 		/// </summary>
 		public void OroscopoKarmico(CPerson person)
 		{
-			throw new System.NotImplementedException();
+			Natale(person, true);
+		}
+
+		private void Natale(CPerson person, bool karmico)
+		{
+			Mode = TipoOroscopo.Natale;
+			Persona = person;
+			Planets = new Dictionary<Planet, CPlanetData>();
+			Houses = new Dictionary<int, CHouseData>();
+			CalcOroscopo(person.Nascita, Planets, Houses, true);
+			Aspects = CAspectData.LoadAll(ref Planets, ref Env, Tolleranza.Born, ref Houses, karmico);
 		}
 
 		/// <summary>
@@ -78,7 +103,62 @@ namespace Bradaza.Common
 		/// </summary>
 		public void CalcOroscopo(CDatiOroscopo data, Dictionary<Planet, CPlanetData> planets, Dictionary<int, CHouseData> houses, bool calcHouses)
 		{
-			throw new System.NotImplementedException();
+			double d = CAstronomia.Giorni(data.CalcDate.Date + data.CalcTime.TimeOfDay) - data.TimeZone / 24d;
+			double asc, mc;
+			CAstronomia.Angoli(d, data.Latitude, data.Longitude, out asc, out mc);
+			if(calcHouses)
+			{
+				// Porphyry houses: each quadrant between the angles (ascendant, IC, descendant, MC)
+				// is divided into three equal arcs of longitude.
+				double[] angoli = { asc, mc + 180d, asc + 180d, mc };
+				for(int i = 1; i <= 12; i++)
+				{
+					if(!houses.ContainsKey(i))
+					{
+						CHouseData casa = new CHouseData();
+						casa.House = Env.HousesInfo[i];
+						houses.Add(i, casa);
+					}
+					double inizio = angoli[(i - 1) / 3];
+					double arco = CAstronomia.Norm(angoli[((i - 1) / 3 + 1) % 4] - inizio);
+					houses[i].Cuspide = CAstronomia.Norm(inizio + arco * ((i - 1) % 3) / 3d);
+				}
+			}
+			foreach(CPlanetInfo info in Env.PlanetsInfo.Values)
+			{
+				CPlanetData pianeta = new CPlanetData();
+				pianeta.Planet = info;
+				switch(info.ID)
+				{
+					case Planet.PuntoDellaFortuna:
+						pianeta.Position = CAstronomia.Norm(asc + CAstronomia.Longitudine(Planet.Luna, d) - CAstronomia.Longitudine(Planet.Sole, d));
+						break;
+					case Planet.NodoNord:
+						pianeta.Position = CAstronomia.NodoLunare(d);
+						break;
+					case Planet.NodoSud:
+						pianeta.Position = CAstronomia.Norm(CAstronomia.NodoLunare(d) + 180d);
+						break;
+					case Planet.Lilith:
+						pianeta.Position = CAstronomia.Apogeo(d);
+						break;
+					default:
+						pianeta.Position = CAstronomia.Longitudine(info.ID, d);
+						break;
+				}
+				if(houses != null)
+				{
+					foreach(CHouseData casa in houses.Values)
+					{
+						double fine = houses[casa.House.ID % 12 + 1].Cuspide;
+						if(CAstronomia.Norm(pianeta.Position - casa.Cuspide) < CAstronomia.Norm(fine - casa.Cuspide))
+						{
+							pianeta.InHouse = casa;
+						}
+					}
+				}
+				planets.Add(info.ID, pianeta);
+			}
 		}
 	}
 
@@ -119,14 +199,19 @@ namespace Bradaza.Common
 	/// </summary>
 	public class CSessagesimale
 	{
+		private int Minuti;
+
 		public CSessagesimale(double gradi)
 		{
-			throw new System.NotImplementedException();
+			Minuti = (int) System.Math.Floor(gradi * 60d + 1E-9d);
 		}
 
+		/// <summary>
+		/// Degrees and minutes, as 12°34'.
+		/// </summary>
 		public string GradiString
 		{
-			get { throw new System.NotImplementedException(); }
+			get { return (Minuti / 60).ToString() + "°" + (Minuti % 60).ToString("00") + "'"; }
 		}
 	}
 
