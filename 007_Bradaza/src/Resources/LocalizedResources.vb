@@ -26,7 +26,7 @@ Namespace Resources
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
                     ' The base name is decoded at run time, and resources are read from the
                     ' assembly that contains this module.
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(StringCodec.DecodeBase64Unicode("QQBzAHQAcgBhAC4ASQBtAGEAZwBlAHMALgBSAGUAcwBvAHUAcgBjAGUAcwA="), GetType(LocalizedResources).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(TextCodec.DecodeBase64Unicode("QQBzAHQAcgBhAC4ASQBtAGEAZwBlAHMALgBSAGUAcwBvAHUAcgBjAGUAcwA="), GetType(LocalizedResources).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan

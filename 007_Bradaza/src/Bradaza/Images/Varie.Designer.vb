@@ -35,37 +35,41 @@ Partial Class Varie
         '
         Me.Icons48x48.ImageStream = CType(resources.GetObject("il48x48.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.Icons48x48.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons48x48.Images.SetKeyName(0, "pil_addressBook_32x32.png")
-        Me.Icons48x48.Images.SetKeyName(1, "pil_chat_32x32.png")
-        Me.Icons48x48.Images.SetKeyName(2, "pil_chrono_32x32.png")
-        Me.Icons48x48.Images.SetKeyName(3, "pil_PenHand_32x32.png")
+        Me.Icons48x48.Images.SetKeyName(0, "funnel_preferences.png")
+        Me.Icons48x48.Images.SetKeyName(1, "lips.png")
+        Me.Icons48x48.Images.SetKeyName(2, "heart.png")
+        Me.Icons48x48.Images.SetKeyName(3, "heart_broken.png")
+        Me.Icons48x48.Images.SetKeyName(4, "toggle.png")
         '
         'Icons32x32
         '
         Me.Icons32x32.ImageStream = CType(resources.GetObject("il32x32.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.Icons32x32.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons32x32.Images.SetKeyName(0, "pil_addressBook_32x32.png")
-        Me.Icons32x32.Images.SetKeyName(1, "pil_chat_32x32.png")
-        Me.Icons32x32.Images.SetKeyName(2, "pil_chrono_32x32.png")
-        Me.Icons32x32.Images.SetKeyName(3, "pil_PenHand_32x32.png")
+        Me.Icons32x32.Images.SetKeyName(0, "funnel_preferences.png")
+        Me.Icons32x32.Images.SetKeyName(1, "lips.png")
+        Me.Icons32x32.Images.SetKeyName(2, "heart.png")
+        Me.Icons32x32.Images.SetKeyName(3, "heart_broken.png")
+        Me.Icons32x32.Images.SetKeyName(4, "toggle.png")
         '
         'Icons24x24
         '
         Me.Icons24x24.ImageStream = CType(resources.GetObject("il24x24.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.Icons24x24.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons24x24.Images.SetKeyName(0, "pil_addressBook_24x24.png")
-        Me.Icons24x24.Images.SetKeyName(1, "pil_chat_24x24.png")
-        Me.Icons24x24.Images.SetKeyName(2, "pil_chrono_24x24.png")
-        Me.Icons24x24.Images.SetKeyName(3, "pil_PenHand_24x24.png")
+        Me.Icons24x24.Images.SetKeyName(0, "funnel_preferences.png")
+        Me.Icons24x24.Images.SetKeyName(1, "lips.png")
+        Me.Icons24x24.Images.SetKeyName(2, "heart.png")
+        Me.Icons24x24.Images.SetKeyName(3, "heart_broken.png")
+        Me.Icons24x24.Images.SetKeyName(4, "toggle.png")
         '
         'Icons16x16
         '
         Me.Icons16x16.ImageStream = CType(resources.GetObject("il16x16.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.Icons16x16.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons16x16.Images.SetKeyName(0, "pil_addressBook_16x16.png")
-        Me.Icons16x16.Images.SetKeyName(1, "pil_chat_16x16.png")
-        Me.Icons16x16.Images.SetKeyName(2, "pil_chrono_16x16.png")
-        Me.Icons16x16.Images.SetKeyName(3, "pil_PenHand_16x16.png")
+        Me.Icons16x16.Images.SetKeyName(0, "funnel_preferences.png")
+        Me.Icons16x16.Images.SetKeyName(1, "lips.png")
+        Me.Icons16x16.Images.SetKeyName(2, "heart.png")
+        Me.Icons16x16.Images.SetKeyName(3, "heart_broken.png")
+        Me.Icons16x16.Images.SetKeyName(4, "toggle.png")
         '
         'Varie
         '

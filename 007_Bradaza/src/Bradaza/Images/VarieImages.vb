@@ -7,5 +7,6 @@ Public Enum VarieImages
   lips
   heart
   heart_broken
+  Toggle
 End Enum
 End Namespace

@@ -1,0 +1,42 @@
+Imports Bradaza.Common
+
+Namespace Bradaza.Images
+Public Class CaseO
+
+    Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
+
+    Private Shared Function GetImageName(ByVal Casa As Integer) As String
+        Dim output As String = ("casa" & Casa.ToString & ".png").ToLower
+        Return output
+    End Function
+
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+
+    Public Function GetImage(ByVal Casa As Integer, ByVal size As ImageSize) As Image
+        If _imageCollectionList.Count = 0 Then
+            FillImageListColInList()
+        End If
+
+
+        Dim output As Image = _
+            _imageCollectionList.Item(size).Images.Item(GetImageName(Casa))
+
+        Return output
+
+    End Function
+    Private Sub FillImageListColInList()
+        _imageCollectionList.Add(ImageSize.Size16x16, Icons16x16)
+        _imageCollectionList.Add(ImageSize.Size24x24, Icons24x24)
+        _imageCollectionList.Add(ImageSize.Size32x32, Icons32x32)
+        _imageCollectionList.Add(ImageSize.Size48x48, Icons48x48)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Bradaza.Images
+Public Class Power
+End Class
+End Namespace
