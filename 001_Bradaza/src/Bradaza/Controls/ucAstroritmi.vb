@@ -1,7 +1,6 @@
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
 
-Imports System.Windows.Forms
 
 Imports Bradaza.Common
 Imports Bradaza.Common.EnumDef
@@ -26,7 +25,7 @@ Namespace Bradaza.Controls
             'reset sfondo
             g.Clear(ColorBackground)
 
-            If Me.idsk1mxos Is Nothing OrElse Me.Inizio Is Nothing Then Return
+            If Me._horoscope Is Nothing OrElse Me.Inizio Is Nothing Then Return
             DrawChart(g)
         End Sub
 
@@ -81,13 +80,13 @@ Namespace Bradaza.Controls
                 dOroscopo.CalcTime = dataDay
 
                 pl1.Clear()
-                Me.idsk1mxos.CalcOroscopo(dOroscopo, pl1, idsk1mxos.Houses, False)
+                Me._horoscope.CalcOroscopo(dOroscopo, pl1, _horoscope.Houses, False)
 
                 aspects.Clear()
-                aspects = CAspectData.LoadAll(idsk1mxos.Planets, pl1, idsk1mxos.Env, Tolleranza.Minimo, idsk1mxos.Houses)
+                aspects = CAspectData.LoadAll(_horoscope.Planets, pl1, _horoscope.Env, Tolleranza.Minimo, _horoscope.Houses)
                 Dim somma As Double = 0
                 nHouse = 0
-                For Each house1 In idsk1mxos.Houses.Values
+                For Each house1 In _horoscope.Houses.Values
                     If house1.House.Argument.Visible Then
                         somma += house1.Power
                         nHouse += 1
@@ -126,7 +125,7 @@ Namespace Bradaza.Controls
             font1 = New System.Drawing.Font("Arial", 12)
             coloro = New SolidBrush(Me.ColorFontGrid)
             intestazione = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & dataDay0.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & dataDay.ToString
-            Me.DrawTextBlock(graphicDraw, intestazione, font1, coloro, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))
+            Me.DrawTextInBox(graphicDraw, intestazione, font1, coloro, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))
 
             Me.EndProgress()
 
@@ -137,14 +136,14 @@ Namespace Bradaza.Controls
 
 #Region "Protected"
         Protected Overrides Sub SetOroscopo(ByRef h As CHoroscope)
-            If Not Me.idsk1mxos Is Nothing Then
-                For Each arg As CArgumentInfo In Me.idsk1mxos.Env.ArgumentsInfo.Values
+            If Not Me._horoscope Is Nothing Then
+                For Each arg As CArgumentInfo In Me._horoscope.Env.ArgumentsInfo.Values
                     RemoveHandler arg.OnVisibleChanged, AddressOf Me.OnVisibleChangedEventHandler
                 Next
             End If
-            idsk1mxos = h
-            If Not Me.idsk1mxos Is Nothing Then
-                For Each arg As CArgumentInfo In Me.idsk1mxos.Env.ArgumentsInfo.Values
+            _horoscope = h
+            If Not Me._horoscope Is Nothing Then
+                For Each arg As CArgumentInfo In Me._horoscope.Env.ArgumentsInfo.Values
                     AddHandler arg.OnVisibleChanged, AddressOf Me.OnVisibleChangedEventHandler
                 Next
 

@@ -16,8 +16,8 @@ Partial Public Class ucBaseOroscopo
     Friend Const DefaultFontName As String = "Arial"
     Friend Const SymbolScale As Double = 0.83
 
-    Friend _zoomRatio As Double
-    Friend _zoomValue As Integer
+    Friend _zoomRatio As Double = Math.PI / 180
+    Friend _zoomValue As Integer = 100
     Friend _rotationAngle As Integer
     Friend _origin As Point
     Friend _viewType As TipoVisualizzazione
@@ -248,6 +248,10 @@ Partial Public Class ucBaseOroscopo
         _centerX = _dimensionX / 2
         _centerY = _dimensionY / 2
         ApplyClipTransform(gr, CInt(_dimensionX), CInt(_dimensionY))
+        gr.TranslateTransform(CSng(_centerX + _origin.X), CSng(_centerY + _origin.Y))
+        gr.ScaleTransform(CSng(_zoomValue / 100), CSng(_zoomValue / 100))
+        gr.RotateTransform(-_rotationAngle)
+        gr.TranslateTransform(CSng(-_centerX), CSng(-_centerY))
 
         _inverseTransform = gr.Transform()
         _inverseTransform.Invert()
@@ -346,7 +350,7 @@ Partial Public Class ucBaseOroscopo
         GetMousePoint(New Point(e.X, e.Y))
     End Sub
 
-    Private Sub ImageBox_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImageBox.MouseWheel
+    Private Sub ImageBox_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImageBox.MouseWheel, Me.MouseWheel
         If e.Delta > 0 Then
             Zoom += 10
         Else

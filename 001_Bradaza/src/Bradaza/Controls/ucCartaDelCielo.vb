@@ -77,8 +77,8 @@ Partial Public Class ucCartaDelCielo
         Dim n2 As Integer
         Dim P As Pen
         Dim A As CAspectData
-        For n2 = 1 To _Chart.Aspects.Count
-            A = _Chart.Aspects.Item(n2)
+        For n2 = 1 To _horoscope.Aspects.Count
+            A = _horoscope.Aspects.Item(n2)
             If A.Pianeta1.Visible And A.Pianeta2.Visible And A.Aspetto.Visible Then
                 P = New Pen(A.Aspetto.Colore)
                 DrawLineF(g, CP1(A.Pianeta1.ID).Trans, CP2(A.Pianeta2.ID).Trans, P)
@@ -88,19 +88,19 @@ Partial Public Class ucCartaDelCielo
     End Sub
     Protected Overrides Sub DrawAll(ByRef g As Graphics)
         MyBase.DrawAll(g)
-        If _Chart Is Nothing Then Exit Sub
+        If _horoscope Is Nothing Then Exit Sub
         CalcDimention(g)
 
-        Select Case _Chart.Mode
+        Select Case _horoscope.Mode
             Case TipoOroscopo.TransitoNatale, TipoOroscopo.Natale
                 ' The dictionaries filled here are read later by DrawAspects, DrawPlanets and
                 ' GetMouseClick, so this call comes first.
-                DisegnaPianeti(g, ToFloat(1), _Chart.Planets, _planetCharts)
+                DisegnaPianeti(g, ToFloat(1), _horoscope.Planets, _planetCharts)
                 ' This shares the same dictionary instance, so hit-testing on the secondary set
                 ' finds the primary planets.
                 _secondaryPlanetCharts = _planetCharts
                 DrawCircleChart(g)
-                DisegnaCuspidi(g, ToFloat(60), _Chart.Houses, SymbolScale, _houseCharts)
+                DisegnaCuspidi(g, ToFloat(60), _horoscope.Houses, SymbolScale, _houseCharts)
 
                 DisegnaGradi(g)
 
@@ -110,18 +110,18 @@ Partial Public Class ucCartaDelCielo
 
             Case TipoOroscopo.Sinastia, TipoOroscopo.Composito
 
-                DisegnaPianeti(g, ToFloat(108), _Chart.Planets, _planetCharts)
-                DisegnaPianeti(g, ToFloat(8), _Chart.Planets2, _secondaryPlanetCharts)
+                DisegnaPianeti(g, ToFloat(108), _horoscope.Planets, _planetCharts)
+                DisegnaPianeti(g, ToFloat(8), _horoscope.Planets2, _secondaryPlanetCharts)
                 DrawCircleChart(g)
 
                 ' Synastry draws only the first house set. Composite also draws the second set
                 ' outermost, which is why GetMouseClick checks _secondaryHouseCharts only in
                 ' composite mode.
-                If _Chart.Mode = TipoOroscopo.Sinastia Then
-                    DisegnaCuspidi(g, ToFloat(105), _Chart.Houses, 0.85, _houseCharts)
+                If _horoscope.Mode = TipoOroscopo.Sinastia Then
+                    DisegnaCuspidi(g, ToFloat(105), _horoscope.Houses, 0.85, _houseCharts)
                 Else
-                    DisegnaCuspidi(g, ToFloat(0), _Chart.Houses2, 1.08, _secondaryHouseCharts)
-                    DisegnaCuspidi(g, ToFloat(100), _Chart.Houses, 0.85, _houseCharts)
+                    DisegnaCuspidi(g, ToFloat(0), _horoscope.Houses2, 1.08, _secondaryHouseCharts)
+                    DisegnaCuspidi(g, ToFloat(100), _horoscope.Houses, 0.85, _houseCharts)
 
                 End If
 
@@ -168,10 +168,10 @@ Partial Public Class ucCartaDelCielo
         Dim P1, p2 As Integer
         Dim tm1, tm2, Xt1, Xt2, Yt1, Yt2 As Single
         GetClickAspect = 0
-        For P1 = 1 To _Chart.Aspects.Count
-            If _Chart.Aspects.Item(P1).Pianeta1.Visible And _Chart.Aspects.Item(P1).Pianeta2.Visible And _Chart.Aspects.Item(P1).Aspetto.Visible Then
-                p2 = _Chart.Aspects.Item(P1).Pianeta1.ID
-                Dim p3 As Integer = _Chart.Aspects.Item(P1).Pianeta2.ID
+        For P1 = 1 To _horoscope.Aspects.Count
+            If _horoscope.Aspects.Item(P1).Pianeta1.Visible And _horoscope.Aspects.Item(P1).Pianeta2.Visible And _horoscope.Aspects.Item(P1).Aspetto.Visible Then
+                p2 = _horoscope.Aspects.Item(P1).Pianeta1.ID
+                Dim p3 As Integer = _horoscope.Aspects.Item(P1).Pianeta2.ID
                 Xt1 = CP1.Item(p2).Trans.X
                 Yt1 = CP1.Item(p2).Trans.Y
                 Xt2 = CP2.Item(p3).Trans.X
@@ -213,9 +213,9 @@ Partial Public Class ucCartaDelCielo
     ''' </summary>
     Private Sub GetClickAspectPt(ByVal c As Integer)
         If c > 0 Then
-            Dim p1 As New HTMLElement(HTMLElemntType.ClickPianeta, TextCodec.DecodeBase64Unicode("MQA="), _Chart.Aspects.Item(c).Pianeta1)
-            Dim a1 As New HTMLElement(HTMLElemntType.ClickAspect, TextCodec.DecodeBase64Unicode("MgA="), _Chart.Aspects.Item(c).Aspetto)
-            Dim p2 As New HTMLElement(HTMLElemntType.ClickPianeta, TextCodec.DecodeBase64Unicode("MwA="), _Chart.Aspects.Item(c).Pianeta2)
+            Dim p1 As New HTMLElement(HTMLElemntType.ClickPianeta, TextCodec.DecodeBase64Unicode("MQA="), _horoscope.Aspects.Item(c).Pianeta1)
+            Dim a1 As New HTMLElement(HTMLElemntType.ClickAspect, TextCodec.DecodeBase64Unicode("MgA="), _horoscope.Aspects.Item(c).Aspetto)
+            Dim p2 As New HTMLElement(HTMLElemntType.ClickPianeta, TextCodec.DecodeBase64Unicode("MwA="), _horoscope.Aspects.Item(c).Pianeta2)
             Dim ht As HTMLElement
             Dim li As New List(Of HTMLElement)
             li.Add(p1)
@@ -238,7 +238,7 @@ Partial Public Class ucCartaDelCielo
             ' TransformPoints rewrites the array in place, hence the one-element array.
             _inverseTransform.TransformPoints(pt)
             p = pt(0)
-            Select Case _Chart.Mode
+            Select Case _horoscope.Mode
                 Case TipoOroscopo.TransitoNatale, TipoOroscopo.Natale
                     p2 = GetClickAspect(_planetCharts, _planetCharts, p.X, p.Y)
                 Case TipoOroscopo.Sinastia, TipoOroscopo.Composito
@@ -253,7 +253,7 @@ Partial Public Class ucCartaDelCielo
 
             If p2 = 0 Then
                 p2 = GetSign(_houseCharts, p.X, p.Y)
-                If p2 = 0 And _Chart.Mode = TipoOroscopo.Composito Then
+                If p2 = 0 And _horoscope.Mode = TipoOroscopo.Composito Then
                     p2 = GetSign(_secondaryHouseCharts, p.X, p.Y)
                 End If
             End If

@@ -134,7 +134,7 @@ Namespace Bradaza.Controls
 
         Protected Overloads Overrides Sub DrawAll(ByRef g As Graphics)
             g.Clear(ColorBackground)
-            If idsk1mxos Is Nothing Or pInizio Is Nothing Then Exit Sub
+            If _horoscope Is Nothing Or pInizio Is Nothing Then Exit Sub
 
             DisegnaTransiti(g)
         End Sub
@@ -185,7 +185,7 @@ Namespace Bradaza.Controls
                 oro.CalcDate = corrente
                 oro.CalcTime = corrente
                 dic.Clear()
-                idsk1mxos.CalcOroscopo(oro, dic, Nothing, False)
+                _horoscope.CalcOroscopo(oro, dic, Nothing, False)
 
                 For indice = 1 To 10
                     If dic(indice).Planet.Visible Then
@@ -218,14 +218,14 @@ Namespace Bradaza.Controls
                 Next
             Next
 
-            If idsk1mxos.Mode <> TipoOroscopo.Cinastriaco Then
+            If _horoscope.Mode <> TipoOroscopo.Cinastriaco Then
                 pGrigliaSegni = True
-                DrawHouses(g, idsk1mxos.Houses, HouseLabelAlignment.[End])
+                DrawHouses(g, _horoscope.Houses, HouseLabelAlignment.[End])
                 DrawSeparator(g, HouseLabelAlignment.Start, True)
             Else
                 pGrigliaSegni = False
-                DrawHouses(g, idsk1mxos.Houses, HouseLabelAlignment.Start)
-                DrawHouses(g, idsk1mxos.Houses2, HouseLabelAlignment.[End])
+                DrawHouses(g, _horoscope.Houses, HouseLabelAlignment.Start)
+                DrawHouses(g, _horoscope.Houses2, HouseLabelAlignment.[End])
                 DrawSeparator(g, HouseLabelAlignment.Start, False)
             End If
             'disegna testo intestazione
@@ -235,7 +235,7 @@ Namespace Bradaza.Controls
             carattere = New Font(TextCodec.DecodeBase64Unicode("pGF2ftVSV23NfgYuu2nR"), 12)
             pennello = New SolidBrush(ColorFontGrid)
             s = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & datatmp.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & corrente.ToString
-            e3BGDsboX(g, s, carattere, pennello, New Point, _dimensionX, pOffsetY)
+            DrawTextInBox(g, s, carattere, pennello, New Point, _dimensionX, pOffsetY)
 
             EndProgress()
         End Sub
@@ -251,8 +251,8 @@ Namespace Bradaza.Controls
             Dim list_num As Integer = 0
             list_num = Int((pt.Y - pOffsetY) / 30) + 1
 
-            If list_num < 1 Or list_num > idsk1mxos.Env.SignsInfo.Count Then Return ""
-            Return idsk1mxos.Env.SignsInfo(list_num).Name
+            If list_num < 1 Or list_num > _horoscope.Env.SignsInfo.Count Then Return ""
+            Return _horoscope.Env.SignsInfo(list_num).Name
         End Function
 
         Private Function GetNextHouse(ByVal id As Integer, ByRef H As Dictionary(Of Integer, CHouseData)) As CHouseData
@@ -281,7 +281,7 @@ Namespace Bradaza.Controls
 
             For Each casa In H.Values
                 ptcasa.Y = pOffsetY + casa.Cuspide
-                e3BGDsboX(g, casa.House.Symbol, carattere, pennello, ptcasa, pOffsetX, 20)
+                DrawTextInBox(g, casa.House.Symbol, carattere, pennello, ptcasa, pOffsetX, 20)
                 If pGrigliaCase Then
                     g.DrawLine(penna, ptlinea.X, ptcasa.Y, ptlinea.X + larghezza, ptcasa.Y)
                 End If
@@ -315,11 +315,11 @@ Namespace Bradaza.Controls
                     ptlinea.X = pOffsetX
                 End If
 
-                For Each segno In idsk1mxos.Env.SignsInfo.Values
+                For Each segno In _horoscope.Env.SignsInfo.Values
                     ptsegno.Y = pOffsetY + (segno.ID - 1) * 30
                     If conSimboli Then
                         pennello = New SolidBrush(segno.Colore)
-                        e3BGDsboX(g, segno.Symbol, carattere, pennello, ptsegno, pOffsetX, _plotHeight / 12)
+                        DrawTextInBox(g, segno.Symbol, carattere, pennello, ptsegno, pOffsetX, _plotHeight / 12)
                         pennello.Dispose()
                     End If
                     If pGrigliaSegni Then
@@ -406,12 +406,12 @@ Namespace Bradaza.Controls
                     s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA=")
                     If s <> "" Then
                         s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA=")
-                        If idsk1mxos.Mode <> TipoOroscopo.Cinastriaco Then
-                            s = s & TextCodec.DecodeBase64Unicode("QwBhAHMAYQAgAA==") & FindHouse(idsk1mxos.Houses, pt)
+                        If _horoscope.Mode <> TipoOroscopo.Cinastriaco Then
+                            s = s & TextCodec.DecodeBase64Unicode("QwBhAHMAYQAgAA==") & FindHouse(_horoscope.Houses, pt)
                         Else
-                            s = s & idsk1mxos.Persona.NomeCompleto & TextCodec.DecodeBase64Unicode("IAA=") & FindHouse(idsk1mxos.Houses, pt)
+                            s = s & _horoscope.Persona.NomeCompleto & TextCodec.DecodeBase64Unicode("IAA=") & FindHouse(_horoscope.Houses, pt)
                             s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA=")
-                            s = s & idsk1mxos.Persona2.NomeCompleto & TextCodec.DecodeBase64Unicode("IAA=") & FindHouse(idsk1mxos.Houses2, pt)
+                            s = s & _horoscope.Persona2.NomeCompleto & TextCodec.DecodeBase64Unicode("IAA=") & FindHouse(_horoscope.Houses2, pt)
                         End If
                     End If
                 End If
@@ -426,32 +426,32 @@ Namespace Bradaza.Controls
             Dim pianeta As CPlanetInfo
             Dim aspect As CAspectInfo
             Dim Argument As CArgumentInfo
-            If idsk1mxos IsNot Nothing Then
-                For Each pianeta In idsk1mxos.Env.PlanetsInfo.Values
+            If _horoscope IsNot Nothing Then
+                For Each pianeta In _horoscope.Env.PlanetsInfo.Values
                     RemoveHandler pianeta.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 
-                For Each aspect In idsk1mxos.Env.AspectsInfo.Values
+                For Each aspect In _horoscope.Env.AspectsInfo.Values
                     RemoveHandler aspect.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 
-                For Each Argument In idsk1mxos.Env.ArgumentsInfo.Values
+                For Each Argument In _horoscope.Env.ArgumentsInfo.Values
                     RemoveHandler Argument.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 
             End If
-            idsk1mxos = h
+            _horoscope = h
 
-            If idsk1mxos IsNot Nothing Then
-                For Each pianeta In idsk1mxos.Env.PlanetsInfo.Values
+            If _horoscope IsNot Nothing Then
+                For Each pianeta In _horoscope.Env.PlanetsInfo.Values
                     AddHandler pianeta.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 
-                For Each aspect In idsk1mxos.Env.AspectsInfo.Values
+                For Each aspect In _horoscope.Env.AspectsInfo.Values
                     AddHandler aspect.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 
-                For Each Argument In idsk1mxos.Env.ArgumentsInfo.Values
+                For Each Argument In _horoscope.Env.ArgumentsInfo.Values
                     AddHandler Argument.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
                 Next
 

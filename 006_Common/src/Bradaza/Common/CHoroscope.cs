@@ -222,6 +222,10 @@ namespace Bradaza.Common
 	{
 		public System.Drawing.PointF Trans;
 		public CPlanetData PlanetData;
+		/// <summary>
+		/// Where the symbol is drawn; Trans is where the aspect lines end.
+		/// </summary>
+		public System.Drawing.PointF SymbolPoint;
 	}
 
 	/// <summary>
@@ -238,5 +242,9 @@ namespace Bradaza.Common
 	public class CHouseChart
 	{
 		public CHouseData HouseData;
+		/// <summary>
+		/// Where the house number is drawn.
+		/// </summary>
+		public System.Drawing.PointF SymbolPoint;
 	}
 }
