@@ -139,7 +139,7 @@ Partial Public Class AstrologiaDataSet
                 Try 
                     Return CType(Me(Me._signsTable.ConsigliAlimentariColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("", e)
+                    Throw New Global.System.Data.StrongTypingException(TextCodec.DecodeBase64String("VABoAGUAIAB2AGEAbAB1AGUAIABmAG8AcgAgAGMAbwBsAHUAbQBuACAAJwBDAG8AbgBzAGkAZwBsAGkAQQBsAGkAbQBlAG4AdABhAHIAaQAnACAAaQBuACAAdABhAGIAbABlACAAJwBTAGkAZwBuAHMAJwAgAGkAcwAgAEQAQgBOAHUAbABsAC4A"), e)
                 End Try
             End Get
             Set

@@ -99,7 +99,6 @@ Partial Public Class AstrologiaDataSet
             MyBase.Columns.Add(Me._descrizioneIntColumn)
             Me._noteIntColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("TgBvAHQAZQBJAG4AdAA="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._noteIntColumn)
-            Me.Locale = New Global.System.Globalization.CultureInfo(TextCodec.DecodeBase64String("aQB0AC0ASQBUAA=="))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -163,11 +162,11 @@ Partial Public Class AstrologiaDataSet
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = TextCodec.DecodeBase64String("")
+            attribute1.Name = TextCodec.DecodeBase64String("bgBhAG0AZQBzAHAAYQBjAGUA")
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = TextCodec.DecodeBase64String("")
+            attribute2.Name = TextCodec.DecodeBase64String("dABhAGIAbABlAFQAeQBwAGUATgBhAG0AZQA=")
             attribute2.FixedValue = TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZABEAGEAdABhAFQAYQBiAGwAZQA=")
             type.Attributes.Add(attribute2)
             type.Particle = sequence

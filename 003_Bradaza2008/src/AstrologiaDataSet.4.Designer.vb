@@ -28,7 +28,7 @@ Partial Public Class AstrologiaDataSet
             MyBase.Columns.Add(Me._typeColumn)
             Me._descriptionColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._descriptionColumn)
-            Me._argumentColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._argumentColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("QQByAGcAdQBtAGUAbgB0AA=="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._argumentColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(TextCodec.DecodeBase64String("QwBvAG4AcwB0AHIAYQBpAG4AdAAxAA=="), New Global.System.Data.DataColumn() {Me._idObjectColumn, Me._idSignColumn, Me._typeColumn}, true))
             Me._idObjectColumn.AllowDBNull = false
@@ -106,11 +106,11 @@ Partial Public Class AstrologiaDataSet
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = TextCodec.DecodeBase64String("")
+            attribute1.Name = TextCodec.DecodeBase64String("bgBhAG0AZQBzAHAAYQBjAGUA")
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = TextCodec.DecodeBase64String("")
+            attribute2.Name = TextCodec.DecodeBase64String("dABhAGIAbABlAFQAeQBwAGUATgBhAG0AZQA=")
             attribute2.FixedValue = TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4ARABhAHQAYQBUAGEAYgBsAGUA")
             type.Attributes.Add(attribute2)
             type.Particle = sequence
@@ -315,7 +315,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = TextCodec.DecodeBase64String("")
+            Me.TableName = TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA==")
             Me.BeginInit
             Me.InitializeColumns
             Me.EndInit
@@ -441,23 +441,23 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
             Me._idOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAE8AZwBnAGUAdAB0AG8A"))
-            Me._tipoOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String(""))
-            Me._imgOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String(""))
-            Me._descOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String(""))
-            Me._noteOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String(""))
+            Me._tipoOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String("VABpAHAAbwBPAGcAZwBlAHQAdABvAA=="))
+            Me._imgOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String("SQBtAGcATwBnAGcAZQB0AHQAbwA="))
+            Me._descOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String("RABlAHMAYwBPAGcAZwBlAHQAdABvAA=="))
+            Me._noteOggettoColumn = MyBase.Columns(TextCodec.DecodeBase64String("TgBvAHQAZQBPAGcAZwBlAHQAdABvAA=="))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitializeColumns()
             Me._idOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAE8AZwBnAGUAdAB0AG8A"), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idOggettoColumn)
-            Me._tipoOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._tipoOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("VABpAHAAbwBPAGcAZwBlAHQAdABvAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._tipoOggettoColumn)
-            Me._imgOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            Me._imgOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBtAGcATwBnAGcAZQB0AHQAbwA="), GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._imgOggettoColumn)
-            Me._descOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._descOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("RABlAHMAYwBPAGcAZwBlAHQAdABvAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._descOggettoColumn)
-            Me._noteOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._noteOggettoColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("TgBvAHQAZQBPAGcAZwBlAHQAdABvAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._noteOggettoColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(TextCodec.DecodeBase64String("QwBvAG4AcwB0AHIAYQBpAG4AdAAxAA=="), New Global.System.Data.DataColumn() {Me._idOggettoColumn, Me._tipoOggettoColumn}, true))
             Me._idOggettoColumn.AllowDBNull = false

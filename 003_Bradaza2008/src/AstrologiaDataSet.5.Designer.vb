@@ -162,7 +162,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = ""
+            Me.TableName = TextCodec.DecodeBase64String("UwBlAHgA")
             Me.BeginInit
             Me.InitializeSexSchema
             Me.EndInit
@@ -267,14 +267,14 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub BindSexColumns()
             Me._idSexColumnField = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAFMAZQB4AA=="))
-            Me._sexColumnField = MyBase.Columns("")
+            Me._sexColumnField = MyBase.Columns(TextCodec.DecodeBase64String("UwBlAHgA"))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitializeSexSchema()
             Me._idSexColumnField = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAFMAZQB4AA=="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSexColumnField)
-            Me._sexColumnField = New Global.System.Data.DataColumn("", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._sexColumnField = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("UwBlAHgA"), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._sexColumnField)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(TextCodec.DecodeBase64String("QwBvAG4AcwB0AHIAYQBpAG4AdAAxAA=="), New Global.System.Data.DataColumn() {Me._idSexColumnField}, true))
             Me._idSexColumnField.AllowDBNull = false
@@ -584,7 +584,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = ""
+            Me.TableName = TextCodec.DecodeBase64String("UwBpAGcAbgBzAA==")
             Me.BeginInit
             Me.BuildColumns
             Me.EndInit

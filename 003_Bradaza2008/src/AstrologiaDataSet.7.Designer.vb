@@ -42,20 +42,20 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property SexRow() As SexRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations(TextCodec.DecodeBase64String(""))),SexRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_SignSexuality_Sex")),SexRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations(TextCodec.DecodeBase64String("")))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_SignSexuality_Sex"))
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property SignsRow() As SignsRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations(TextCodec.DecodeBase64String(""))),SignsRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FKSignsignSexualityZODSign")),SignsRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations(TextCodec.DecodeBase64String("")))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FKSignsignSexualityZODSign"))
             End Set
         End Property
         
@@ -485,7 +485,7 @@ Partial Public Class AstrologiaDataSet
                 Try 
                     Return CType(Me(Me._signsTable.FioriImgColumn),Byte())
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(TextCodec.DecodeBase64String(""), e)
+                    Throw New Global.System.Data.StrongTypingException(TextCodec.DecodeBase64String("VABoAGUAIAB2AGEAbAB1AGUAIABmAG8AcgAgAGMAbwBsAHUAbQBuACAAJwBGAGkAbwByAGkASQBtAGcAJwAgAGkAbgAgAHQAYQBiAGwAZQAgACcAUwBpAGcAbgBzACcAIABpAHMAIABEAEIATgB1AGwAbAAuAA=="), e)
                 End Try
             End Get
             Set

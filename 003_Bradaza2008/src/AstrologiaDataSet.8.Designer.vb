@@ -86,7 +86,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitializeColumns()
             Me._idSign1Column = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMQA="))
-            Me._idSign2Column = MyBase.Columns(TextCodec.DecodeBase64String(""))
+            Me._idSign2Column = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMgA="))
             Me._descriptionColumn = MyBase.Columns(TextCodec.DecodeBase64String("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="))
         End Sub
         
@@ -94,7 +94,7 @@ Partial Public Class AstrologiaDataSet
         Private Sub InitializeSchema()
             Me._idSign1Column = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMQA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign1Column)
-            Me._idSign2Column = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String(""), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._idSign2Column = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMgA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign2Column)
             Me._descriptionColumn = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._descriptionColumn)
@@ -173,12 +173,12 @@ Partial Public Class AstrologiaDataSet
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = TextCodec.DecodeBase64String("")
+            attribute1.Name = TextCodec.DecodeBase64String("bgBhAG0AZQBzAHAAYQBjAGUA")
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = TextCodec.DecodeBase64String("")
-            attribute2.FixedValue = TextCodec.DecodeBase64String("")
+            attribute2.Name = TextCodec.DecodeBase64String("dABhAGIAbABlAFQAeQBwAGUATgBhAG0AZQA=")
+            attribute2.FixedValue = TextCodec.DecodeBase64String("UwBpAGcAbgBUAG8AUwBpAGcAbgBEAGEAdABhAFQAYQBiAGwAZQA=")
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable

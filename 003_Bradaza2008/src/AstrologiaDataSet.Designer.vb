@@ -77,7 +77,7 @@ Partial Public Class AstrologiaDataSet
             AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
             Return
         End If
-        Dim strSchema As String = CStr(info.GetValue(TextCodec.DecodeBase64String(""), GetType(String)))
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
@@ -87,11 +87,11 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("UABsAGEAYwBlAHMA")) Is Nothing)) Then
                 MyBase.Tables.Add(New PlacesDataTable(ds.Tables(TextCodec.DecodeBase64String("UABsAGEAYwBlAHMA"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SexDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBlAHgA")) Is Nothing)) Then
+                MyBase.Tables.Add(New SexDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBlAHgA"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SignsDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBzAA==")) Is Nothing)) Then
+                MyBase.Tables.Add(New SignsDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBzAA=="))))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA")) Is Nothing)) Then
                 MyBase.Tables.Add(New InterpretationsDataTable(ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA"))))
@@ -99,8 +99,8 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4A")) Is Nothing)) Then
                 MyBase.Tables.Add(New ObjectInSignDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4A"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New HouseInSignDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(Global.Microsoft.VisualBasic.ChrW(72) & Global.Microsoft.VisualBasic.ChrW(111) & Global.Microsoft.VisualBasic.ChrW(117) & Global.Microsoft.VisualBasic.ChrW(115) & Global.Microsoft.VisualBasic.ChrW(101) & Global.Microsoft.VisualBasic.ChrW(73) & Global.Microsoft.VisualBasic.ChrW(110) & Global.Microsoft.VisualBasic.ChrW(83) & Global.Microsoft.VisualBasic.ChrW(105) & Global.Microsoft.VisualBasic.ChrW(103) & Global.Microsoft.VisualBasic.ChrW(110) & "") Is Nothing)) Then
+                MyBase.Tables.Add(New HouseInSignDataTable(ds.Tables(Global.Microsoft.VisualBasic.ChrW(72) & Global.Microsoft.VisualBasic.ChrW(111) & Global.Microsoft.VisualBasic.ChrW(117) & Global.Microsoft.VisualBasic.ChrW(115) & Global.Microsoft.VisualBasic.ChrW(101) & Global.Microsoft.VisualBasic.ChrW(73) & Global.Microsoft.VisualBasic.ChrW(110) & Global.Microsoft.VisualBasic.ChrW(83) & Global.Microsoft.VisualBasic.ChrW(105) & Global.Microsoft.VisualBasic.ChrW(103) & Global.Microsoft.VisualBasic.ChrW(110) & "")))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAEgAbwB1AHMAZQA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New ObjectInHouseDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAEgAbwB1AHMAZQA="))))
@@ -108,14 +108,14 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBTAGUAeAB1AGEAbABpAHQAeQA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New SignSexualityDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBTAGUAeAB1AGEAbABpAHQAeQA="))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SignToSignDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables("SignToSign") Is Nothing)) Then
+                MyBase.Tables.Add(New SignToSignDataTable(ds.Tables("SignToSign")))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZAA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New InterpretazioniGridDataTable(ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZAA="))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New OggettiGridDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA==")) Is Nothing)) Then
+                MyBase.Tables.Add(New OggettiGridDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA=="))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -307,11 +307,11 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("UABsAGEAYwBlAHMA")) Is Nothing)) Then
                 MyBase.Tables.Add(New PlacesDataTable(ds.Tables(TextCodec.DecodeBase64String("UABsAGEAYwBlAHMA"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SexDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBlAHgA")) Is Nothing)) Then
+                MyBase.Tables.Add(New SexDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBlAHgA"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SignsDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBzAA==")) Is Nothing)) Then
+                MyBase.Tables.Add(New SignsDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBzAA=="))))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA")) Is Nothing)) Then
                 MyBase.Tables.Add(New InterpretationsDataTable(ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB0AGkAbwBuAHMA"))))
@@ -319,8 +319,8 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4A")) Is Nothing)) Then
                 MyBase.Tables.Add(New ObjectInSignDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAFMAaQBnAG4A"))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New HouseInSignDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(Global.Microsoft.VisualBasic.ChrW(72) & Global.Microsoft.VisualBasic.ChrW(111) & Global.Microsoft.VisualBasic.ChrW(117) & Global.Microsoft.VisualBasic.ChrW(115) & Global.Microsoft.VisualBasic.ChrW(101) & Global.Microsoft.VisualBasic.ChrW(73) & Global.Microsoft.VisualBasic.ChrW(110) & Global.Microsoft.VisualBasic.ChrW(83) & Global.Microsoft.VisualBasic.ChrW(105) & Global.Microsoft.VisualBasic.ChrW(103) & Global.Microsoft.VisualBasic.ChrW(110) & "") Is Nothing)) Then
+                MyBase.Tables.Add(New HouseInSignDataTable(ds.Tables(Global.Microsoft.VisualBasic.ChrW(72) & Global.Microsoft.VisualBasic.ChrW(111) & Global.Microsoft.VisualBasic.ChrW(117) & Global.Microsoft.VisualBasic.ChrW(115) & Global.Microsoft.VisualBasic.ChrW(101) & Global.Microsoft.VisualBasic.ChrW(73) & Global.Microsoft.VisualBasic.ChrW(110) & Global.Microsoft.VisualBasic.ChrW(83) & Global.Microsoft.VisualBasic.ChrW(105) & Global.Microsoft.VisualBasic.ChrW(103) & Global.Microsoft.VisualBasic.ChrW(110) & "")))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAEgAbwB1AHMAZQA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New ObjectInHouseDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBiAGoAZQBjAHQASQBuAEgAbwB1AHMAZQA="))))
@@ -328,14 +328,14 @@ Partial Public Class AstrologiaDataSet
             If (Not (ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBTAGUAeAB1AGEAbABpAHQAeQA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New SignSexualityDataTable(ds.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBTAGUAeAB1AGEAbABpAHQAeQA="))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New SignToSignDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables("SignToSign") Is Nothing)) Then
+                MyBase.Tables.Add(New SignToSignDataTable(ds.Tables("SignToSign")))
             End If
             If (Not (ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZAA=")) Is Nothing)) Then
                 MyBase.Tables.Add(New InterpretazioniGridDataTable(ds.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZAA="))))
             End If
-            If (Not (ds.Tables(TextCodec.DecodeBase64String("")) Is Nothing)) Then
-                MyBase.Tables.Add(New OggettiGridDataTable(ds.Tables(TextCodec.DecodeBase64String(""))))
+            If (Not (ds.Tables(TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA==")) Is Nothing)) Then
+                MyBase.Tables.Add(New OggettiGridDataTable(ds.Tables(TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA=="))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -378,13 +378,13 @@ Partial Public Class AstrologiaDataSet
                 Me._places.InitVars()
             End If
         End If
-        Me._sex = CType(MyBase.Tables(TextCodec.DecodeBase64String("")), SexDataTable)
+        Me._sex = CType(MyBase.Tables(TextCodec.DecodeBase64String("UwBlAHgA")), SexDataTable)
         If (initTable = True) Then
             If (Not (Me._sex) Is Nothing) Then
                 Me._sex.BindSexColumns()
             End If
         End If
-        Me._signs = CType(MyBase.Tables(TextCodec.DecodeBase64String("")), SignsDataTable)
+        Me._signs = CType(MyBase.Tables(TextCodec.DecodeBase64String("UwBpAGcAbgBzAA==")), SignsDataTable)
         If (initTable = True) Then
             If (Not (Me._signs) Is Nothing) Then
                 Me._signs.InitColumns()
@@ -402,7 +402,7 @@ Partial Public Class AstrologiaDataSet
                 Me._objectInSign.LoadColumns()
             End If
         End If
-        Me._houseInSign = CType(MyBase.Tables(TextCodec.DecodeBase64String("")), HouseInSignDataTable)
+        Me._houseInSign = CType(MyBase.Tables(Global.Microsoft.VisualBasic.ChrW(72) & Global.Microsoft.VisualBasic.ChrW(111) & Global.Microsoft.VisualBasic.ChrW(117) & Global.Microsoft.VisualBasic.ChrW(115) & Global.Microsoft.VisualBasic.ChrW(101) & Global.Microsoft.VisualBasic.ChrW(73) & Global.Microsoft.VisualBasic.ChrW(110) & Global.Microsoft.VisualBasic.ChrW(83) & Global.Microsoft.VisualBasic.ChrW(105) & Global.Microsoft.VisualBasic.ChrW(103) & Global.Microsoft.VisualBasic.ChrW(110) & ""), HouseInSignDataTable)
         If (initTable = True) Then
             If (Not (Me._houseInSign) Is Nothing) Then
                 Me._houseInSign.InitVars()
@@ -420,7 +420,7 @@ Partial Public Class AstrologiaDataSet
                 Me._signSexuality.InitializeVars()
             End If
         End If
-        Me._signToSign = CType(MyBase.Tables(TextCodec.DecodeBase64String("")), SignToSignDataTable)
+        Me._signToSign = CType(MyBase.Tables("SignToSign"), SignToSignDataTable)
         If (initTable = True) Then
             If (Not (Me._signToSign) Is Nothing) Then
                 Me._signToSign.InitializeColumns()
@@ -432,7 +432,7 @@ Partial Public Class AstrologiaDataSet
                 Me._interpretazioniGrid.InitVars()
             End If
         End If
-        Me._oggettiGrid = CType(MyBase.Tables(TextCodec.DecodeBase64String("")), OggettiGridDataTable)
+        Me._oggettiGrid = CType(MyBase.Tables(TextCodec.DecodeBase64String("TwBnAGcAZQB0AHQAaQBHAHIAaQBkAA==")), OggettiGridDataTable)
         If (initTable = True) Then
             If (Not (Me._oggettiGrid) Is Nothing) Then
                 Me._oggettiGrid.InitVars()
@@ -442,8 +442,8 @@ Partial Public Class AstrologiaDataSet
         Me._secondRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADcALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._signObjectInSignRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADkALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._fourthRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADgALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._fifthRelation = Me.Relations(TextCodec.DecodeBase64String(""))
-        Me._signSignSexualityRelation = Me.Relations(TextCodec.DecodeBase64String(""))
+        Me._fifthRelation = Me.Relations("FK_SignSexuality_Sex")
+        Me._signSignSexualityRelation = Me.Relations("FKSignsignSexualityZODSign")
         Me._seventhRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEEALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._eighthRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEIALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
     End Sub
