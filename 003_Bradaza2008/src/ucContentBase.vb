@@ -9,7 +9,14 @@ Public Class ucContentBase
     Private signButtons As Dictionary(Of Bradaza.Common.CSignInfo, Janus.Windows.Ribbon.ButtonCommand) = New Dictionary(Of Bradaza.Common.CSignInfo, Janus.Windows.Ribbon.ButtonCommand)
     Private houseButtons As Dictionary(Of Bradaza.Common.CHouseInfo, Janus.Windows.Ribbon.ButtonCommand) = New Dictionary(Of Bradaza.Common.CHouseInfo, Janus.Windows.Ribbon.ButtonCommand)
 
-    Public ParentRibbon As Janus.Windows.Ribbon.Ribbon
+    Public Property ParentRibbon() As Janus.Windows.Ribbon.Ribbon
+        Get
+            Return Ribbon
+        End Get
+        Set(ByVal value As Janus.Windows.Ribbon.Ribbon)
+            Ribbon = value
+        End Set
+    End Property
     Dim mKarmico As Boolean = False
 
 #End Region
@@ -57,15 +64,15 @@ Public Class ucContentBase
         BuildButtonCommand(TextCodec.DecodeBase64String("VAA="), _
                     TextCodec.DecodeBase64String("TQBvAHMAdAByAGEAIABUAHUAdAB0AGkA"), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf ArgumentsCommand_Click, False, False)
 
         BuildButtonCommand(TextCodec.DecodeBase64String("TgA="), _
                     TextCodec.DecodeBase64String("TgBhAHMAYwBvAG4AZABpACAAVAB1AHQAdABpAA=="), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf ArgumentsCommand_Click, False, False)
 
         AddSeparator(group)
@@ -75,8 +82,8 @@ Public Class ucContentBase
                          CreateButtonCommand(info, _
                                     info.ID.ToString, _
                                     group, _
-                                    argumentImages.GetImage(info.ID, Bradaza.Images.ImageSize._32x32), _
-                                    argumentImages.GetImage(info.ID, Bradaza.Images.ImageSize._16x16), _
+                                    argumentImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size32x32), _
+                                    argumentImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size16x16), _
                                     AddressOf ArgumentsCommand_Click))
         Next
 
@@ -115,15 +122,15 @@ Public Class ucContentBase
         BuildButtonCommand(TextCodec.DecodeBase64String("VAA="), _
                     TextCodec.DecodeBase64String("TQBvAHMAdAByAGEAIABUAHUAdAB0AGkA"), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf AspectsCommand_Click, False, False)
 
         BuildButtonCommand(TextCodec.DecodeBase64String("TgA="), _
                     TextCodec.DecodeBase64String("TgBhAHMAYwBvAG4AZABpACAAVAB1AHQAdABpAA=="), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf AspectsCommand_Click, False, False)
 
         AddSeparator(group)
@@ -133,8 +140,8 @@ Public Class ucContentBase
                          CreateButtonCommand(info, _
                                     info.ID.ToString, _
                                     group, _
-                                    aspectImages.GetImage(info.ID, Bradaza.Images.ImageSize._32x32), _
-                                    aspectImages.GetImage(info.ID, Bradaza.Images.ImageSize._16x16), _
+                                    aspectImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size32x32), _
+                                    aspectImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size16x16), _
                                     AddressOf AspectsCommand_Click))
         Next
 
@@ -204,15 +211,15 @@ Public Class ucContentBase
         BuildButtonCommand(TextCodec.DecodeBase64String("VAA="), _
                     TextCodec.DecodeBase64String("TQBvAHMAdAByAGEAIABUAHUAdAB0AGkA"), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf PlanetsCommand_Click, False, False)
 
         BuildButtonCommand(TextCodec.DecodeBase64String("TgA="), _
                     TextCodec.DecodeBase64String("TgBhAHMAYwBvAG4AZABpACAAVAB1AHQAdABpAA=="), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf PlanetsCommand_Click, False, False)
 
         AddSeparator(group)
@@ -230,8 +237,8 @@ Public Class ucContentBase
                             CreateButtonCommand(Planet, _
                                         Planet.ID.ToString, _
                                         group, _
-                                        planetImages.GetImage(Planet.ID, Bradaza.Images.ImageSize._32x32), _
-                                        planetImages.GetImage(Planet.ID, Bradaza.Images.ImageSize._16x16), _
+                                        planetImages.GetImage(Planet.ID, Bradaza.Images.ImageSize.Size32x32), _
+                                        planetImages.GetImage(Planet.ID, Bradaza.Images.ImageSize.Size16x16), _
                                         AddressOf PlanetsCommand_Click))
             Me.planetButtons(Planet).Checked = Not Planet.Visible
         Next
@@ -338,15 +345,15 @@ Public Class ucContentBase
         BuildButtonCommand(TextCodec.DecodeBase64String("VAA="), _
                     TextCodec.DecodeBase64String("TQBvAHMAdAByAGEAIABUAHUAdAB0AGkA"), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf SignsCommand_Click, False, False)
 
         BuildButtonCommand(TextCodec.DecodeBase64String("TgA="), _
                     TextCodec.DecodeBase64String("TgBhAHMAYwBvAG4AZABpACAAVAB1AHQAdABpAA=="), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf SignsCommand_Click, False, False)
 
         AddSeparator(group)
@@ -356,8 +363,8 @@ Public Class ucContentBase
                              CreateButtonCommand(info, _
                                          info.ID.ToString, _
                                          group, _
-                                         signImages.GetImage(info.ID, Bradaza.Images.ImageSize._32x32), _
-                                         signImages.GetImage(info.ID, Bradaza.Images.ImageSize._16x16), _
+                                         signImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size32x32), _
+                                         signImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size16x16), _
                                          AddressOf SignsCommand_Click))
         Next
 
@@ -394,15 +401,15 @@ Public Class ucContentBase
         BuildButtonCommand(TextCodec.DecodeBase64String("VAA="), _
                     TextCodec.DecodeBase64String("TQBvAHMAdAByAGEAIABUAHUAdAB0AGkA"), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf HousesCommand_Click, False, False)
 
         BuildButtonCommand(TextCodec.DecodeBase64String("TgA="), _
                     TextCodec.DecodeBase64String("TgBhAHMAYwBvAG4AZABpACAAVAB1AHQAdABpAA=="), _
                     group, _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._32x32), _
-                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize._16x16), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size32x32), _
+                    miscImages.GetImage(Bradaza.Images.VarieImages.Toggle, Bradaza.Images.ImageSize.Size16x16), _
                     AddressOf HousesCommand_Click, False, False)
 
         AddSeparator(group)
@@ -412,8 +419,8 @@ Public Class ucContentBase
                              CreateButtonCommand(info, _
                                          CStr(info.ID) & TextCodec.DecodeBase64String("sAAgAEMAYQBzAGEA"), _
                                          group, _
-                                         houseImages.GetImage(info.ID, Bradaza.Images.ImageSize._32x32), _
-                                         houseImages.GetImage(info.ID, Bradaza.Images.ImageSize._16x16), _
+                                         houseImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size32x32), _
+                                         houseImages.GetImage(info.ID, Bradaza.Images.ImageSize.Size16x16), _
                                          AddressOf HousesCommand_Click))
 
         Next
