@@ -40,6 +40,7 @@ Public Class frmMain
         For Each chart As ucBaseOroscopo In New ucBaseOroscopo() {Ruota, Transiti, Astroritmi}
             Dim page As New TabPage(chart.GetType().Name.Substring(2))
             chart.Dock = DockStyle.Fill
+            chart.ColorBackground = Color.White
             page.Controls.Add(chart)
             pages.TabPages.Add(page)
             Select Case kind

@@ -25,7 +25,7 @@ namespace Janus.Windows.Ribbon
 		{
 			Tabs = new RibbonTabCollection(this);
 			Dock = DockStyle.Top;
-			Height = 96;
+			Height = 110;
 		}
 
 		public RibbonTabCollection Tabs { get; private set; }
@@ -58,7 +58,7 @@ namespace Janus.Windows.Ribbon
 
 	public class RibbonTab : TabPage
 	{
-		private readonly FlowLayoutPanel panel = new FlowLayoutPanel { Dock = DockStyle.Fill, WrapContents = false };
+		private readonly FlowLayoutPanel panel = new FlowLayoutPanel { Dock = DockStyle.Fill, WrapContents = false, AutoScroll = true };
 
 		public RibbonTab()
 		{
@@ -97,11 +97,12 @@ namespace Janus.Windows.Ribbon
 
 	public class RibbonGroup : GroupBox
 	{
-		private readonly FlowLayoutPanel panel = new FlowLayoutPanel { Dock = DockStyle.Fill, WrapContents = false };
+		private readonly FlowLayoutPanel panel = new FlowLayoutPanel { AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink, Location = new Point(3, 16), WrapContents = false };
 
 		public RibbonGroup()
 		{
 			AutoSize = true;
+			AutoSizeMode = AutoSizeMode.GrowAndShrink;
 			Controls.Add(panel);
 			Commands = new CommandCollection(panel);
 		}
