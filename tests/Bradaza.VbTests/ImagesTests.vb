@@ -3,8 +3,7 @@ Public Class ImagesTests
     <Fact>
     Public Sub EveryImageSetGivesImagesOfTheAskedSize()
         Dim lati As New Dictionary(Of Bradaza.Images.ImageSize, Integer) From {
-            {Bradaza.Images.ImageSize.Size48x48, 48}, {Bradaza.Images.ImageSize.Size32x32, 32},
-            {Bradaza.Images.ImageSize.Size24x24, 24}, {Bradaza.Images.ImageSize.Size16x16, 16}}
+            {Bradaza.Images.ImageSize.Size32x32, 32}, {Bradaza.Images.ImageSize.Size16x16, 16}}
         For Each lato In lati
             Dim atteso As New Size(lato.Value, lato.Value)
             For Each a As Bradaza.Common.EnumDef.ArgumentType In [Enum].GetValues(GetType(Bradaza.Common.EnumDef.ArgumentType))

@@ -25,28 +25,9 @@ Partial Class Argomenti
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Argomenti))
-        Me.Icons48x48 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons32x32 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Icons24x24 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons16x16 = New System.Windows.Forms.ImageList(Me.components)
         Me.SuspendLayout()
-        '
-        'Icons48x48
-        '
-        Me.Icons48x48.ImageStream = CType(resources.GetObject("il48x48.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons48x48.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons48x48.Images.SetKeyName(0, "personalita.png")
-        Me.Icons48x48.Images.SetKeyName(1, "denaro.png")
-        Me.Icons48x48.Images.SetKeyName(2, "comunicazione.png")
-        Me.Icons48x48.Images.SetKeyName(3, "famiglia.png")
-        Me.Icons48x48.Images.SetKeyName(4, "amore.png")
-        Me.Icons48x48.Images.SetKeyName(5, "lavoro.png")
-        Me.Icons48x48.Images.SetKeyName(6, "unioni.png")
-        Me.Icons48x48.Images.SetKeyName(7, "trasformazione.png")
-        Me.Icons48x48.Images.SetKeyName(8, "viaggi.png")
-        Me.Icons48x48.Images.SetKeyName(9, "carriera.png")
-        Me.Icons48x48.Images.SetKeyName(10, "amicizie.png")
-        Me.Icons48x48.Images.SetKeyName(11, "nodes.png")
         '
         'Icons32x32
         '
@@ -64,23 +45,6 @@ Partial Class Argomenti
         Me.Icons32x32.Images.SetKeyName(9, "carriera.png")
         Me.Icons32x32.Images.SetKeyName(10, "amicizie.png")
         Me.Icons32x32.Images.SetKeyName(11, "nodes.png")
-        '
-        'Icons24x24
-        '
-        Me.Icons24x24.ImageStream = CType(resources.GetObject("il24x24.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons24x24.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons24x24.Images.SetKeyName(0, "personalita.png")
-        Me.Icons24x24.Images.SetKeyName(1, "denaro.png")
-        Me.Icons24x24.Images.SetKeyName(2, "comunicazione.png")
-        Me.Icons24x24.Images.SetKeyName(3, "famiglia.png")
-        Me.Icons24x24.Images.SetKeyName(4, "amore.png")
-        Me.Icons24x24.Images.SetKeyName(5, "lavoro.png")
-        Me.Icons24x24.Images.SetKeyName(6, "unioni.png")
-        Me.Icons24x24.Images.SetKeyName(7, "trasformazione.png")
-        Me.Icons24x24.Images.SetKeyName(8, "viaggi.png")
-        Me.Icons24x24.Images.SetKeyName(9, "carriera.png")
-        Me.Icons24x24.Images.SetKeyName(10, "amicizie.png")
-        Me.Icons24x24.Images.SetKeyName(11, "nodes.png")
         '
         'Icons16x16
         '
@@ -109,9 +73,7 @@ Partial Class Argomenti
 
     End Sub
 
-    Friend WithEvents Icons48x48 As System.Windows.Forms.ImageList
     Friend WithEvents Icons32x32 As System.Windows.Forms.ImageList
-    Friend WithEvents Icons24x24 As System.Windows.Forms.ImageList
     Friend WithEvents Icons16x16 As System.Windows.Forms.ImageList
 End Class
 End Namespace

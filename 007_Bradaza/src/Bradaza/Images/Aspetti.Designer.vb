@@ -25,23 +25,9 @@ Partial Class Aspetti
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Aspetti))
-        Me.Icons48x48 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons32x32 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Icons24x24 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons16x16 = New System.Windows.Forms.ImageList(Me.components)
         Me.SuspendLayout()
-        '
-        'Icons48x48
-        '
-        Me.Icons48x48.ImageStream = CType(resources.GetObject("il48x48.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons48x48.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons48x48.Images.SetKeyName(0, "congiunzione.png")
-        Me.Icons48x48.Images.SetKeyName(1, "semisestile.png")
-        Me.Icons48x48.Images.SetKeyName(2, "sestile.png")
-        Me.Icons48x48.Images.SetKeyName(3, "quadratura.png")
-        Me.Icons48x48.Images.SetKeyName(4, "trigono.png")
-        Me.Icons48x48.Images.SetKeyName(5, "quinconce.png")
-        Me.Icons48x48.Images.SetKeyName(6, "opposizione.png")
         '
         'Icons32x32
         '
@@ -54,18 +40,6 @@ Partial Class Aspetti
         Me.Icons32x32.Images.SetKeyName(4, "trigono.png")
         Me.Icons32x32.Images.SetKeyName(5, "quinconce.png")
         Me.Icons32x32.Images.SetKeyName(6, "opposizione.png")
-        '
-        'Icons24x24
-        '
-        Me.Icons24x24.ImageStream = CType(resources.GetObject("il24x24.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons24x24.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons24x24.Images.SetKeyName(0, "congiunzione.png")
-        Me.Icons24x24.Images.SetKeyName(1, "semisestile.png")
-        Me.Icons24x24.Images.SetKeyName(2, "sestile.png")
-        Me.Icons24x24.Images.SetKeyName(3, "quadratura.png")
-        Me.Icons24x24.Images.SetKeyName(4, "trigono.png")
-        Me.Icons24x24.Images.SetKeyName(5, "quinconce.png")
-        Me.Icons24x24.Images.SetKeyName(6, "opposizione.png")
         '
         'Icons16x16
         '
@@ -89,9 +63,7 @@ Partial Class Aspetti
 
     End Sub
 
-    Friend WithEvents Icons48x48 As System.Windows.Forms.ImageList
     Friend WithEvents Icons32x32 As System.Windows.Forms.ImageList
-    Friend WithEvents Icons24x24 As System.Windows.Forms.ImageList
     Friend WithEvents Icons16x16 As System.Windows.Forms.ImageList
 End Class
 End Namespace

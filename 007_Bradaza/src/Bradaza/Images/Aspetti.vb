@@ -34,9 +34,7 @@ Public Class Aspetti
     End Function
     Private Sub FillImageListColInList()
         _imageCollectionList.Add(ImageSize.Size16x16, Icons16x16)
-        _imageCollectionList.Add(ImageSize.Size24x24, Icons24x24)
         _imageCollectionList.Add(ImageSize.Size32x32, Icons32x32)
-        _imageCollectionList.Add(ImageSize.Size48x48, Icons48x48)
     End Sub
 End Class
 End Namespace

@@ -25,28 +25,9 @@ Partial Class CaseO
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CaseO))
-        Me.Icons48x48 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons32x32 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Icons24x24 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons16x16 = New System.Windows.Forms.ImageList(Me.components)
         Me.SuspendLayout()
-        '
-        'Icons48x48
-        '
-        Me.Icons48x48.ImageStream = CType(resources.GetObject("il48x48.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons48x48.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons48x48.Images.SetKeyName(0, "casa1.png")
-        Me.Icons48x48.Images.SetKeyName(1, "casa2.png")
-        Me.Icons48x48.Images.SetKeyName(2, "casa3.png")
-        Me.Icons48x48.Images.SetKeyName(3, "casa4.png")
-        Me.Icons48x48.Images.SetKeyName(4, "casa5.png")
-        Me.Icons48x48.Images.SetKeyName(5, "casa6.png")
-        Me.Icons48x48.Images.SetKeyName(6, "casa7.png")
-        Me.Icons48x48.Images.SetKeyName(7, "casa8.png")
-        Me.Icons48x48.Images.SetKeyName(8, "casa9.png")
-        Me.Icons48x48.Images.SetKeyName(9, "casa10.png")
-        Me.Icons48x48.Images.SetKeyName(10, "casa11.png")
-        Me.Icons48x48.Images.SetKeyName(11, "casa12.png")
         '
         'Icons32x32
         '
@@ -64,23 +45,6 @@ Partial Class CaseO
         Me.Icons32x32.Images.SetKeyName(9, "casa10.png")
         Me.Icons32x32.Images.SetKeyName(10, "casa11.png")
         Me.Icons32x32.Images.SetKeyName(11, "casa12.png")
-        '
-        'Icons24x24
-        '
-        Me.Icons24x24.ImageStream = CType(resources.GetObject("il24x24.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons24x24.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons24x24.Images.SetKeyName(0, "casa1.png")
-        Me.Icons24x24.Images.SetKeyName(1, "casa2.png")
-        Me.Icons24x24.Images.SetKeyName(2, "casa3.png")
-        Me.Icons24x24.Images.SetKeyName(3, "casa4.png")
-        Me.Icons24x24.Images.SetKeyName(4, "casa5.png")
-        Me.Icons24x24.Images.SetKeyName(5, "casa6.png")
-        Me.Icons24x24.Images.SetKeyName(6, "casa7.png")
-        Me.Icons24x24.Images.SetKeyName(7, "casa8.png")
-        Me.Icons24x24.Images.SetKeyName(8, "casa9.png")
-        Me.Icons24x24.Images.SetKeyName(9, "casa10.png")
-        Me.Icons24x24.Images.SetKeyName(10, "casa11.png")
-        Me.Icons24x24.Images.SetKeyName(11, "casa12.png")
         '
         'Icons16x16
         '
@@ -109,9 +73,7 @@ Partial Class CaseO
 
     End Sub
 
-    Friend WithEvents Icons48x48 As System.Windows.Forms.ImageList
     Friend WithEvents Icons32x32 As System.Windows.Forms.ImageList
-    Friend WithEvents Icons24x24 As System.Windows.Forms.ImageList
     Friend WithEvents Icons16x16 As System.Windows.Forms.ImageList
 End Class
 End Namespace

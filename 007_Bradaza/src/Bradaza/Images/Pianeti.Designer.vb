@@ -25,30 +25,9 @@ Partial Class Pianeti
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Pianeti))
-        Me.Icons48x48 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons32x32 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Icons24x24 = New System.Windows.Forms.ImageList(Me.components)
         Me.Icons16x16 = New System.Windows.Forms.ImageList(Me.components)
         Me.SuspendLayout()
-        '
-        'Icons48x48
-        '
-        Me.Icons48x48.ImageStream = CType(resources.GetObject("il48x48.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons48x48.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons48x48.Images.SetKeyName(0, "sole.png")
-        Me.Icons48x48.Images.SetKeyName(1, "luna.png")
-        Me.Icons48x48.Images.SetKeyName(2, "mercurio.png")
-        Me.Icons48x48.Images.SetKeyName(3, "venere.png")
-        Me.Icons48x48.Images.SetKeyName(4, "marte.png")
-        Me.Icons48x48.Images.SetKeyName(5, "giove.png")
-        Me.Icons48x48.Images.SetKeyName(6, "saturno.png")
-        Me.Icons48x48.Images.SetKeyName(7, "urano.png")
-        Me.Icons48x48.Images.SetKeyName(8, "nettuno.png")
-        Me.Icons48x48.Images.SetKeyName(9, "plutone.png")
-        Me.Icons48x48.Images.SetKeyName(10, "puntodellafortuna.png")
-        Me.Icons48x48.Images.SetKeyName(11, "nodonord.png")
-        Me.Icons48x48.Images.SetKeyName(12, "nodosud.png")
-        Me.Icons48x48.Images.SetKeyName(13, "lilith.png")
         '
         'Icons32x32
         '
@@ -68,25 +47,6 @@ Partial Class Pianeti
         Me.Icons32x32.Images.SetKeyName(11, "nodonord.png")
         Me.Icons32x32.Images.SetKeyName(12, "nodosud.png")
         Me.Icons32x32.Images.SetKeyName(13, "lilith.png")
-        '
-        'Icons24x24
-        '
-        Me.Icons24x24.ImageStream = CType(resources.GetObject("il24x24.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.Icons24x24.TransparentColor = System.Drawing.Color.Transparent
-        Me.Icons24x24.Images.SetKeyName(0, "sole.png")
-        Me.Icons24x24.Images.SetKeyName(1, "luna.png")
-        Me.Icons24x24.Images.SetKeyName(2, "mercurio.png")
-        Me.Icons24x24.Images.SetKeyName(3, "venere.png")
-        Me.Icons24x24.Images.SetKeyName(4, "marte.png")
-        Me.Icons24x24.Images.SetKeyName(5, "giove.png")
-        Me.Icons24x24.Images.SetKeyName(6, "saturno.png")
-        Me.Icons24x24.Images.SetKeyName(7, "urano.png")
-        Me.Icons24x24.Images.SetKeyName(8, "nettuno.png")
-        Me.Icons24x24.Images.SetKeyName(9, "plutone.png")
-        Me.Icons24x24.Images.SetKeyName(10, "puntodellafortuna.png")
-        Me.Icons24x24.Images.SetKeyName(11, "nodonord.png")
-        Me.Icons24x24.Images.SetKeyName(12, "nodosud.png")
-        Me.Icons24x24.Images.SetKeyName(13, "lilith.png")
         '
         'Icons16x16
         '
@@ -117,9 +77,7 @@ Partial Class Pianeti
 
     End Sub
 
-    Friend WithEvents Icons48x48 As System.Windows.Forms.ImageList
     Friend WithEvents Icons32x32 As System.Windows.Forms.ImageList
-    Friend WithEvents Icons24x24 As System.Windows.Forms.ImageList
     Friend WithEvents Icons16x16 As System.Windows.Forms.ImageList
 End Class
 End Namespace
