@@ -49,7 +49,7 @@ Public Class ucContentBase
 
         With tab
             .Key = ""
-            .Text = ""
+            .Text = TextCodec.DecodeBase64String("QQByAGcAbwBtAGUAbgB0AGkA")
             .Visible = True
         End With
 
@@ -330,7 +330,7 @@ Public Class ucContentBase
 
         With tab
             .Key = TextCodec.DecodeBase64String("cgB0AFMAZQBnAG4AaQA=")
-            .Text = ""
+            .Text = TextCodec.DecodeBase64String("UwBlAGcAbgBpAA==")
             .Visible = True
         End With
 

@@ -74,12 +74,13 @@ Public Class RibbonTests
     End Function
 
     <Fact>
-    Public Sub EveryTabHasAButtonPerItemAndShowAllAndHideAll()
+    Public Sub EveryTabHasACaptionAButtonPerItemAndShowAllAndHideAll()
         Using window As Form = Open(Natal)
             Dim env As CEnvironment = Find(Of ucCartaDelCielo)(window).Oroscopo.Env
             Dim counts As Integer() = {env.ArgumentsInfo.Count, env.AspectsInfo.Count, env.PlanetsInfo.Count, env.SignsInfo.Count, env.HousesInfo.Count}
             Assert.Equal(5, Find(Of Ribbon)(window).Tabs.Count)
             For tab As Integer = 0 To 4
+                Assert.NotEmpty(Find(Of Ribbon)(window).Tabs(tab).Text)
                 Assert.Equal(counts(tab) + 2, Buttons(window, tab).Count)
             Next
             Assert.Same(env.PlanetsInfo(EnumDef.Planet.Sole), Buttons(window, 2)(2).Tag)
