@@ -61,6 +61,12 @@ Partial Public Class ucBaseOroscopo
             For Each el As CAspectInfo In _horoscope.Env.AspectsInfo.Values
                 RemoveHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
             Next
+            For Each el As CSignInfo In _horoscope.Env.SignsInfo.Values
+                RemoveHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
+            Next
+            For Each el As CHouseInfo In _horoscope.Env.HousesInfo.Values
+                RemoveHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
+            Next
         End If
 
         _horoscope = h
@@ -70,6 +76,12 @@ Partial Public Class ucBaseOroscopo
                 AddHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
             Next
             For Each el As CAspectInfo In _horoscope.Env.AspectsInfo.Values
+                AddHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
+            Next
+            For Each el As CSignInfo In _horoscope.Env.SignsInfo.Values
+                AddHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
+            Next
+            For Each el As CHouseInfo In _horoscope.Env.HousesInfo.Values
                 AddHandler el.OnVisibleChanged, AddressOf OnVisibleChangedEventHandler
             Next
             RedrawControl()
@@ -343,6 +355,7 @@ Partial Public Class ucBaseOroscopo
     End Sub
 
     Private Sub ImageBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImageBox.MouseDown
+        Focus()
         GetMouseClick(New Point(e.X, e.Y))
     End Sub
 
