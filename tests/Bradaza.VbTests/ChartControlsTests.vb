@@ -157,6 +157,40 @@ Public Class ChartControlsTests
     End Sub
 
     <Fact>
+    Public Sub HidingASignOrAHouseRedrawsWithoutIt()
+        Dim h As New Common.CHoroscope(Env(), Mario)
+        Dim ctl As New Controls.ucCartaDelCielo
+        Using f As Form = Ospita(ctl, 600, 600, h)
+            Dim ariete As Common.CSignInfo = h.Env.SignsInfo(Common.EnumDef.Signs.Aries)
+            Dim casa As Common.CHouseData = h.Houses(1)
+            Dim mezzoCasa As Double = casa.Cuspide + ((h.Houses(2).Cuspide - casa.Cuspide + 360) Mod 360) / 2
+            Dim pAriete As Point? = Dove(ctl, 15, Html.HTMLElemntType.ClickSegno, ariete)
+            Dim cuspide As New Point(CInt(300 - Math.Cos(casa.Cuspide * Math.PI / 180) * 150), CInt(300 + Math.Sin(casa.Cuspide * Math.PI / 180) * 150))
+            Using bmp As Bitmap = Immagine(ctl)
+                Assert.True(Pixel(bmp, Intorno(pAriete, 12), ariete.Colore) > 0)
+                Assert.True(Pixel(bmp, Intorno(cuspide, 2), ctl.ColorHouse) > 0)
+            End Using
+
+            Dim dipinti As Integer = 0
+            AddHandler ctl.Controls(0).Paint, Sub() dipinti += 1
+            ariete.Visible = False
+            Application.DoEvents()
+            Assert.True(dipinti > 0)
+            dipinti = 0
+            casa.House.Visible = False
+            Application.DoEvents()
+            Assert.True(dipinti > 0)
+
+            Assert.False(Dove(ctl, 15, Html.HTMLElemntType.ClickSegno, ariete).HasValue)
+            Assert.False(Dove(ctl, mezzoCasa, Html.HTMLElemntType.ClickHouse, casa.House).HasValue)
+            Using bmp As Bitmap = Immagine(ctl)
+                Assert.Equal(0, Pixel(bmp, Intorno(pAriete, 12), ariete.Colore))
+                Assert.Equal(0, Pixel(bmp, Intorno(cuspide, 2), ctl.ColorHouse))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ZoomRotationAndTheMouseWheelMoveThePlanets()
         Dim h As New Common.CHoroscope(Env(), Mario)
         Dim ctl As New Controls.ucCartaDelCielo
@@ -174,6 +208,11 @@ Public Class ChartControlsTests
             Application.DoEvents()
             Assert.InRange(Distanza(Dove(ctl, sole.Position, Html.HTMLElemntType.ClickPianeta, sole.Planet)), d / 2 - 3, d / 2 + 3)
 
+            Dim altro As New TextBox
+            f.Controls.Add(altro)
+            altro.Focus()
+            Mouse(ctl.Controls(0), "OnMouseDown", 300, 300)
+            Assert.True(ctl.Focused)
             Mouse(ctl, "OnMouseWheel", 300, 300, 120)
             Assert.Equal(60, ctl.Zoom)
         End Using

@@ -23,7 +23,8 @@ Partial Public Class ucCartaDelCielo
     End Sub
 
     ''' <summary>
-    ''' Draws the sign ring: a line at the start of each sign and its symbol in its colour.
+    ''' Draws the sign ring: a line at the start of each sign and, for a visible sign, its symbol
+    ''' in its colour.
     ''' </summary>
     Private Sub DisegnaGradi(ByRef g As Graphics)
         Dim r As Double = RaggioSegni()
@@ -32,14 +33,14 @@ Partial Public Class ucCartaDelCielo
         _signCharts = New Dictionary(Of Common.EnumDef.Signs, Common.CSignChart)
         For Each s As Common.CSignInfo In _horoscope.Env.SignsInfo.Values
             DrawLineF(g, PuntoGradi((s.ID - 1) * 30, r), PuntoGradi((s.ID - 1) * 30, _chartRadius), P)
-            DisegnaSimbolo(g, s.Symbol, fnt, s.Colore, PuntoGradi((s.ID - 1) * 30 + 15, (r + _chartRadius) / 2), ToFloat(_chartRadius - r))
+            If s.Visible Then DisegnaSimbolo(g, s.Symbol, fnt, s.Colore, PuntoGradi((s.ID - 1) * 30 + 15, (r + _chartRadius) / 2), ToFloat(_chartRadius - r))
             _signCharts.Add(s.ID, New Common.CSignChart With {.Sign = s})
         Next
         fnt.Dispose()
         P.Dispose()
     End Sub
     ''' <summary>
-    ''' Draws the cusp lines from offset inside the outer ring to the aspect circle (outwards to
+    ''' Draws the cusp lines of the visible houses from offset inside the outer ring to the aspect circle (outwards to
     ''' scale times the radius when scale is above 1), and each house number at scale times the
     ''' radius in the middle of its house.
     ''' </summary>
@@ -51,8 +52,10 @@ Partial Public Class ucCartaDelCielo
         For Each h As Common.CHouseData In houses.Values
             Dim ampiezza As Double = (houses(h.House.ID Mod houses.Count + 1).Cuspide - h.Cuspide + 360) Mod 360
             Dim c As New Common.CHouseChart With {.HouseData = h, .SymbolPoint = PuntoGradi(h.Cuspide + ampiezza / 2, _chartRadius * scale)}
-            DrawLineF(g, PuntoGradi(h.Cuspide, _chartRadius - offset), PuntoGradi(h.Cuspide, r), P)
-            DisegnaSimbolo(g, h.House.Symbol, fnt, ColorFontHouse, c.SymbolPoint, ToFloat(SymbolFontSize * 2))
+            If h.House.Visible Then
+                DrawLineF(g, PuntoGradi(h.Cuspide, _chartRadius - offset), PuntoGradi(h.Cuspide, r), P)
+                DisegnaSimbolo(g, h.House.Symbol, fnt, ColorFontHouse, c.SymbolPoint, ToFloat(SymbolFontSize * 2))
+            End If
             charts.Add(h.House.ID, c)
         Next
         fnt.Dispose()
@@ -94,21 +97,22 @@ Partial Public Class ucCartaDelCielo
         GetClickPianeta(GetGradi, charts)
     End Function
     ''' <summary>
-    ''' Returns the house whose number is under the point, or 0, and raises its click.
+    ''' Returns the visible house whose number is under the point, or 0, and raises its click.
     ''' </summary>
     Private Function GetSign(ByRef charts As Dictionary(Of Common.EnumDef.Planet, Common.CHouseChart), ByVal x As Single, ByVal y As Single) As Integer
         For Each c As Common.CHouseChart In charts.Values
-            If Distanza(c.SymbolPoint, x, y) < SymbolFontSize / 2 Then GetSign = c.HouseData.House.ID
+            If c.HouseData.House.Visible AndAlso Distanza(c.SymbolPoint, x, y) < SymbolFontSize / 2 Then GetSign = c.HouseData.House.ID
         Next
         GetClickCasa(GetSign, charts)
     End Function
     ''' <summary>
-    ''' Returns the sign of the ring under the point, or 0, and raises its click.
+    ''' Returns the visible sign of the ring under the point, or 0, and raises its click.
     ''' </summary>
     Private Function GetSpazioSegni(ByVal x As Single, ByVal y As Single) As Integer
         Dim d As Double = Distanza(New PointF(ToFloat(_centerX), ToFloat(_centerY)), x, y)
         If d >= RaggioSegni() And d <= _chartRadius Then
             GetSpazioSegni = Int(((Math.Atan2(y - _centerY, _centerX - x) / _zoomRatio + 360) Mod 360) / 30) + 1
+            If Not _signCharts(GetSpazioSegni).Sign.Visible Then GetSpazioSegni = 0
         End If
         GetClickSegno(GetSpazioSegni)
     End Function
