@@ -40,9 +40,9 @@ Partial Public Class ucCartaDelCielo
         P.Dispose()
     End Sub
     ''' <summary>
-    ''' Draws the cusp lines of the visible houses from offset inside the outer ring to the aspect circle (outwards to
-    ''' scale times the radius when scale is above 1), and each house number at scale times the
-    ''' radius in the middle of its house.
+    ''' Draws the cusp line of each visible house from offset inside the outer ring to the aspect
+    ''' circle (outwards to scale times the radius when scale is above 1), and its number at scale
+    ''' times the radius in the middle of the house.
     ''' </summary>
     Private Sub DisegnaCuspidi(ByRef g As Graphics, ByVal offset As Single, ByVal houses As Dictionary(Of Integer, Common.CHouseData), ByVal scale As Double, ByRef charts As Dictionary(Of Common.EnumDef.Planet, Common.CHouseChart))
         Dim P As New Pen(ColorHouse)
