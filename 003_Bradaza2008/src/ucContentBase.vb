@@ -259,7 +259,7 @@ Public Class ucContentBase
     Friend Sub ResetPlanets()
         For Each Planet As Bradaza.Common.CPlanetInfo In Environment.PlanetsInfo.Values
             If Planet.Karmico Then
-                Planet.Visible = False
+                Planet.Visible = Karmico
             Else
                 Planet.Visible = Planet.DefaultVisible
             End If

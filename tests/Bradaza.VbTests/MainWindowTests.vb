@@ -129,10 +129,12 @@ Public Class RibbonTests
             Dim planets As Dictionary(Of EnumDef.Planet, CPlanetInfo) = Find(Of ucCartaDelCielo)(window).Oroscopo.Env.PlanetsInfo
             Assert.True(planets(EnumDef.Planet.Lilith).Visible)
             Assert.True(planets(EnumDef.Planet.Sole).Visible)
+            Assert.False(Buttons(window, 2).First(Function(b) b.Tag Is planets(EnumDef.Planet.Lilith)).Checked)
         End Using
         Using window As Form = Open(Natal)
             Dim planets As Dictionary(Of EnumDef.Planet, CPlanetInfo) = Find(Of ucCartaDelCielo)(window).Oroscopo.Env.PlanetsInfo
             Assert.False(planets(EnumDef.Planet.Lilith).Visible)
+            Assert.True(Buttons(window, 2).First(Function(b) b.Tag Is planets(EnumDef.Planet.Lilith)).Checked)
             Assert.Equal(planets(EnumDef.Planet.PuntoDellaFortuna).DefaultVisible, planets(EnumDef.Planet.PuntoDellaFortuna).Visible)
         End Using
     End Sub
