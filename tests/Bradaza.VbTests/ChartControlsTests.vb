@@ -222,9 +222,9 @@ Public Class ChartControlsTests
     Public Sub SaveWritesAJpegThatOpens()
         Dim ctl As New Controls.ucCartaDelCielo
         Using f As Form = Ospita(ctl, 600, 600, New Common.CHoroscope(Env(), Mario))
-            Using img As Image = Image.FromFile(ctl.Save("carta"))
+            Using img As Image = Image.FromFile(ctl.Save("carta", 1000, 700))
                 Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, img.RawFormat.Guid)
-                Assert.Equal(New Size(2100, 3000), img.Size)
+                Assert.Equal(New Size(700, 1000), img.Size)
             End Using
         End Using
     End Sub

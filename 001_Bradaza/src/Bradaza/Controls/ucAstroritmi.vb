@@ -126,6 +126,8 @@ Namespace Bradaza.Controls
             coloro = New SolidBrush(Me.ColorFontGrid)
             intestazione = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & dataDay0.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & dataDay.ToString
             Me.DrawTextInBox(graphicDraw, intestazione, font1, coloro, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))
+            DirectCast(font1, Font).Dispose()
+            DirectCast(coloro, SolidBrush).Dispose()
 
             Me.EndProgress()
 

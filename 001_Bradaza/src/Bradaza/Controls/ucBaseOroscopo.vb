@@ -206,6 +206,7 @@ Partial Public Class ucBaseOroscopo
         fmt.FormatFlags = Opt
         Dim rf As New RectangleF(pt, sz)
         gr.DrawString(s, fnt, br, rf, fmt)
+        fmt.Dispose()
     End Sub
 
     Friend Sub DrawTextInRectangleF(ByRef gr As Graphics, ByVal s As String, ByRef fnt As Font, ByVal br As SolidBrush, ByRef pt As PointF, ByRef sz As SizeF, ByVal Allineamento As StringAlignment, ByVal Opt As StringFormatFlags)
@@ -215,6 +216,7 @@ Partial Public Class ucBaseOroscopo
         fmt.FormatFlags = Opt
         Dim rf As New RectangleF(pt, sz)
         gr.DrawString(s, fnt, br, rf, fmt)
+        fmt.Dispose()
     End Sub
     Friend Sub DrawTextInBox(ByRef gr As Graphics, ByVal s As String, ByRef fnt As Font, ByVal br As SolidBrush, ByRef pt As Point, ByVal w As Integer, ByVal h As Integer)
         DrawTextInRectangle(gr, s, fnt, br, pt, New Size(w, h), StringAlignment.Center, StringFormatFlags.LineLimit)
@@ -333,7 +335,9 @@ Partial Public Class ucBaseOroscopo
             rect.Height = pt.Y - pt2.Y
         End If
         DrawGradient(g, rect, color1, color2, mode)
-        g.DrawRectangle(New Pen(Border, 0.1), rect)
+        Dim myPen As New Pen(Border, 0.1)
+        g.DrawRectangle(myPen, rect)
+        myPen.Dispose()
     End Sub
     Public Sub DrawGradient(ByRef g As Graphics, ByVal pt As PointF, ByVal sz As SizeF, ByVal color1 As Color, ByVal color2 As Color, ByVal mode As LinearGradientMode)
         DrawGradient(g, New RectangleF(pt, sz), color1, color2, mode)
@@ -344,7 +348,7 @@ Partial Public Class ucBaseOroscopo
         rect0 = New RectangleF(0, 0, Me.Width, Me.Height)
         myBrush = New LinearGradientBrush(rect0, color1, color2, mode)
         g.FillRectangle(myBrush, rect)
-
+        myBrush.Dispose()
     End Sub
 
 #End Region
@@ -401,9 +405,12 @@ Partial Public Class ucBaseOroscopo
         Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
         Dim g As Graphics = Graphics.FromImage(bmp)
         DrawAll(g)
+        g.Dispose()
 
         If Rotate <> 0 Then
-            Return RotateImage(bmp, Rotate)
+            Dim rotated As Bitmap = RotateImage(bmp, Rotate)
+            bmp.Dispose()
+            Return rotated
         End If
         Return bmp
     End Function
@@ -463,6 +470,7 @@ Partial Public Class ucBaseOroscopo
         ' Draw the result onto the output Bitmap.
         ReDim Preserve pts(2)
         g.DrawImage(inputImg, pts)
+        g.Dispose()
 
         Return result
     End Function
@@ -471,12 +479,8 @@ Partial Public Class ucBaseOroscopo
         Dim ruota As Integer
         If Not FileName = "" Then
             ruota = 270
-            Width = 3000
-            Height = 2100
         Else
             ruota = 0
-            Width = 3000
-            Height = 3000
         End If
 
         img = GetImage(Width, Height, ruota)

@@ -219,7 +219,6 @@ Namespace Bradaza.Controls
             Next
 
             If _horoscope.Mode <> TipoOroscopo.Cinastriaco Then
-                pGrigliaSegni = True
                 DrawHouses(g, _horoscope.Houses, HouseLabelAlignment.[End])
                 DrawSeparator(g, HouseLabelAlignment.Start, True)
             Else
@@ -236,6 +235,8 @@ Namespace Bradaza.Controls
             pennello = New SolidBrush(ColorFontGrid)
             s = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & datatmp.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & corrente.ToString
             DrawTextInBox(g, s, carattere, pennello, New Point, _dimensionX, pOffsetY)
+            DirectCast(carattere, Font).Dispose()
+            DirectCast(pennello, SolidBrush).Dispose()
 
             EndProgress()
         End Sub
@@ -288,6 +289,7 @@ Namespace Bradaza.Controls
             Next
 
             penna.Dispose()
+            DirectCast(carattere, Font).Dispose()
             CallByName(pennello, TextCodec.DecodeBase64Unicode("RABpAHMAcABvAHMAZQA="), CallType.Method)
         End Sub
 
@@ -329,6 +331,7 @@ Namespace Bradaza.Controls
             End If
 
             penna.Dispose()
+            DirectCast(carattere, Font).Dispose()
         End Sub
 
 #End Region
