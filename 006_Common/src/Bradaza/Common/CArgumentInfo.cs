@@ -45,30 +45,35 @@ namespace Bradaza.Common
 			Bradaza.Common.Absolute.Reader rdr = new Bradaza.Common.Absolute.Reader();
 			functionReturnValue = new System.Collections.Generic.Dictionary<Bradaza.Common.EnumDef.ArgumentType, CArgumentInfo>();
 
-			rdr.Open();
-            rdr.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEgAbwB1AHMAZQBzAA=="));
-
-			while(rdr.Read())
+			try
 			{
-				CArgumentInfo InfoArg = new CArgumentInfo();
+				rdr.Open();
+				rdr.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEgAbwB1AHMAZQBzAA=="));
 
-				InfoArg.ID = (Bradaza.Common.EnumDef.ArgumentType) Microsoft.VisualBasic.CompilerServices.
-					Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEgAbwB1AHMAZQA=")));
-				InfoArg.Name = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
-				InfoArg.ArgumentExt = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("QQByAGcAdQBtAGUAbgB0AEUAeAB0AA==")));
-				InfoArg.Description = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToString(rdr.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
-				InfoArg.Colore = System.Drawing.Color.FromArgb(Microsoft.
-					VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
-				InfoArg.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.
-					ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
+				while(rdr.Read())
+				{
+					CArgumentInfo InfoArg = new CArgumentInfo();
 
-				functionReturnValue.Add(InfoArg.ID, InfoArg);
+					InfoArg.ID = (Bradaza.Common.EnumDef.ArgumentType) Microsoft.VisualBasic.CompilerServices.
+						Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEgAbwB1AHMAZQA=")));
+					InfoArg.Name = Microsoft.VisualBasic.CompilerServices.Conversions.
+						ToString(rdr.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
+					InfoArg.ArgumentExt = Microsoft.VisualBasic.CompilerServices.Conversions.
+						ToString(rdr.GetString(StringHelpers.FromBase64Unicode("QQByAGcAdQBtAGUAbgB0AEUAeAB0AA==")));
+					InfoArg.Description = Microsoft.VisualBasic.CompilerServices.Conversions.
+						ToString(rdr.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
+					InfoArg.Colore = System.Drawing.Color.FromArgb(Microsoft.
+						VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
+					InfoArg.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.
+						ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
+
+					functionReturnValue.Add(InfoArg.ID, InfoArg);
+				}
 			}
-
-			rdr.Close();
+			finally
+			{
+				rdr.Close();
+			}
 
 			return functionReturnValue;
 		}

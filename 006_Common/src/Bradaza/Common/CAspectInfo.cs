@@ -26,26 +26,32 @@ namespace Bradaza.Common
 
             Absolute.Reader ad = new Absolute.Reader();
             functionReturnValue = new Dictionary<Aspects, CAspectInfo>();
-            ad.Open();
-            ad.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEEAcwBwAGUAYwB0AHMA"));
-            while (ad.Read())
+            try
             {
-                var pi = new CAspectInfo();
-                pi.ID = (Aspects)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEEAcwBwAGUAYwB0AA==")));
-                pi.Name = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
-                pi.Description = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
-                pi.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("QgBvAHIAbgBUAG8AbABsAGUAcgBhAG4AYwBlAA==")));
-                pi.DailyTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("RABhAGkAbAB5AFQAbwBsAGwAZQByAGEAbgBjAGUA")));
-                pi.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RABlAGcAcgBlAGUAcwA=")));
-                pi.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("UABvAHcAZQByAA==")));
-                pi.Effetto = (Effetto)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RQBmAGYAZQB0AHQAbwA=")));
-                pi.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
-                pi.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("UwB5AG0AYgBvAGwA")));
-                pi.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("RABlAGYAYQB1AGwAdABWAGkAcwBpAGIAbABlAA==")));
-                pi.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
-                functionReturnValue.Add(pi.ID, pi);
+                ad.Open();
+                ad.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEEAcwBwAGUAYwB0AHMA"));
+                while (ad.Read())
+                {
+                    var pi = new CAspectInfo();
+                    pi.ID = (Aspects)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEEAcwBwAGUAYwB0AA==")));
+                    pi.Name = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
+                    pi.Description = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
+                    pi.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("QgBvAHIAbgBUAG8AbABsAGUAcgBhAG4AYwBlAA==")));
+                    pi.DailyTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("RABhAGkAbAB5AFQAbwBsAGwAZQByAGEAbgBjAGUA")));
+                    pi.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RABlAGcAcgBlAGUAcwA=")));
+                    pi.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("UABvAHcAZQByAA==")));
+                    pi.Effetto = (Effetto)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RQBmAGYAZQB0AHQAbwA=")));
+                    pi.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
+                    pi.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("UwB5AG0AYgBvAGwA")));
+                    pi.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("RABlAGYAYQB1AGwAdABWAGkAcwBpAGIAbABlAA==")));
+                    pi.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
+                    functionReturnValue.Add(pi.ID, pi);
+                }
             }
-            ad.Close();
+            finally
+            {
+                ad.Close();
+            }
 
             return functionReturnValue;
 

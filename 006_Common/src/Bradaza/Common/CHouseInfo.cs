@@ -22,18 +22,24 @@ namespace Bradaza.Common
 		{
 			Dictionary<int, CHouseInfo> functionReturnValue = new Dictionary<int, CHouseInfo>();
 			Absolute.Reader rdr = new Absolute.Reader();
-			rdr.Open();
-			rdr.OpenQuery("SELECT * FROM Houses ORDER BY IDHouse");
-			while(rdr.Read())
+			try
 			{
-				CHouseInfo info = new CHouseInfo();
-				info.ID = System.Convert.ToInt32(rdr.GetNumber("IDHouse"));
-				info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
-				info.Argument = arguments[(ArgumentType) info.ID];
-				info.intVisible = true;
-				functionReturnValue.Add(info.ID, info);
+				rdr.Open();
+				rdr.OpenQuery("SELECT * FROM Houses ORDER BY IDHouse");
+				while(rdr.Read())
+				{
+					CHouseInfo info = new CHouseInfo();
+					info.ID = System.Convert.ToInt32(rdr.GetNumber("IDHouse"));
+					info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
+					info.Argument = arguments[(ArgumentType) info.ID];
+					info.intVisible = true;
+					functionReturnValue.Add(info.ID, info);
+				}
 			}
-			rdr.Close();
+			finally
+			{
+				rdr.Close();
+			}
 			return functionReturnValue;
 		}
 	}

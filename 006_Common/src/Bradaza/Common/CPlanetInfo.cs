@@ -29,22 +29,28 @@ namespace Bradaza.Common
 		{
 			Dictionary<Planet, CPlanetInfo> functionReturnValue = new Dictionary<Planet, CPlanetInfo>();
 			Absolute.Reader rdr = new Absolute.Reader();
-			rdr.Open();
-			rdr.OpenQuery("SELECT * FROM Planets ORDER BY IDPlanet");
-			while(rdr.Read())
+			try
 			{
-				CPlanetInfo info = new CPlanetInfo();
-				info.ID = (Planet) System.Convert.ToInt32(rdr.GetNumber("IDPlanet"));
-				info.Name = System.Convert.ToString(rdr.GetString("Name"));
-				info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
-				info.GruppoAspetti = System.Convert.ToInt32(rdr.GetNumber("GruppoAspetti"));
-				info.Karmico = System.Convert.ToBoolean(rdr.GetNumber("Karmico"));
-				info.Colore = Generali.RGB2ARGB(System.Convert.ToInt32(rdr.GetNumber("Colore")));
-				info.DefaultVisible = System.Convert.ToBoolean(rdr.GetNumber("DefaultVisible"));
-				info.intVisible = info.DefaultVisible;
-				functionReturnValue.Add(info.ID, info);
+				rdr.Open();
+				rdr.OpenQuery("SELECT * FROM Planets ORDER BY IDPlanet");
+				while(rdr.Read())
+				{
+					CPlanetInfo info = new CPlanetInfo();
+					info.ID = (Planet) System.Convert.ToInt32(rdr.GetNumber("IDPlanet"));
+					info.Name = System.Convert.ToString(rdr.GetString("Name"));
+					info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
+					info.GruppoAspetti = System.Convert.ToInt32(rdr.GetNumber("GruppoAspetti"));
+					info.Karmico = System.Convert.ToBoolean(rdr.GetNumber("Karmico"));
+					info.Colore = Generali.RGB2ARGB(System.Convert.ToInt32(rdr.GetNumber("Colore")));
+					info.DefaultVisible = System.Convert.ToBoolean(rdr.GetNumber("DefaultVisible"));
+					info.intVisible = info.DefaultVisible;
+					functionReturnValue.Add(info.ID, info);
+				}
 			}
-			rdr.Close();
+			finally
+			{
+				rdr.Close();
+			}
 			return functionReturnValue;
 		}
 	}

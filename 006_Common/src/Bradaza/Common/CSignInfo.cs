@@ -20,19 +20,25 @@ namespace Bradaza.Common
 		{
 			Dictionary<Signs, CSignInfo> functionReturnValue = new Dictionary<Signs, CSignInfo>();
 			Absolute.Reader rdr = new Absolute.Reader();
-			rdr.Open();
-			rdr.OpenQuery("SELECT * FROM Signs ORDER BY IDSign");
-			while(rdr.Read())
+			try
 			{
-				CSignInfo info = new CSignInfo();
-				info.ID = (Signs) System.Convert.ToInt32(rdr.GetNumber("IDSign"));
-				info.Name = System.Convert.ToString(rdr.GetString("Name"));
-				info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
-				info.Colore = Generali.RGB2ARGB(System.Convert.ToInt32(rdr.GetNumber("Colore")));
-				info.intVisible = true;
-				functionReturnValue.Add(info.ID, info);
+				rdr.Open();
+				rdr.OpenQuery("SELECT * FROM Signs ORDER BY IDSign");
+				while(rdr.Read())
+				{
+					CSignInfo info = new CSignInfo();
+					info.ID = (Signs) System.Convert.ToInt32(rdr.GetNumber("IDSign"));
+					info.Name = System.Convert.ToString(rdr.GetString("Name"));
+					info.Symbol = System.Convert.ToString(rdr.GetString("Symbol"));
+					info.Colore = Generali.RGB2ARGB(System.Convert.ToInt32(rdr.GetNumber("Colore")));
+					info.intVisible = true;
+					functionReturnValue.Add(info.ID, info);
+				}
 			}
-			rdr.Close();
+			finally
+			{
+				rdr.Close();
+			}
 			return functionReturnValue;
 		}
 	}

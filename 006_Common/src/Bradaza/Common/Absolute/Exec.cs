@@ -13,10 +13,12 @@ namespace Bradaza.Common.Absolute
 		/// <returns>The number of rows affected.</returns>
 		public int ExecuteSQL(string sqlInsert, params OleDbParameter[] @params)
 		{
-			OleDbCommand cmd = CreateCommand();
-			cmd.CommandText = sqlInsert;
-			cmd.Parameters.AddRange(@params);
-			return cmd.ExecuteNonQuery();
+			using(OleDbCommand cmd = CreateCommand())
+			{
+				cmd.CommandText = sqlInsert;
+				cmd.Parameters.AddRange(@params);
+				return cmd.ExecuteNonQuery();
+			}
 		}
 	}
 }
