@@ -31,15 +31,15 @@ Namespace Bradaza.Controls
 
         Private Sub DrawChart(ByVal graphicDraw As Graphics)
             Dim aspects As Dictionary(Of Integer, CAspectData)
-            Dim nAspect, nHouse As Integer
-            Dim dataDay, dataDay1 As DateTime
+            Dim nColonna, nHouse As Integer
+            Dim dataDay As DateTime
 
             Dim dOroscopo As New CDatiOroscopo
-            Dim coloro As Object
+            Dim pennello As SolidBrush
             Dim dataDay0 As DateTime
             Dim pl1 As New Dictionary(Of Planet, CPlanetData)
             Dim house1 As CHouseData
-            Dim font1 As Object
+            Dim font1 As Font
             Dim intestazione As String
 
             aspects = New Dictionary(Of Integer, CAspectData)
@@ -59,12 +59,12 @@ Namespace Bradaza.Controls
             dOroscopo.Longitude = Me.Inizio.Longitude
             dOroscopo.TimeZone = Me.Inizio.TimeZone
 
-            Dim stepDiVotrey As Integer = 5
+            Dim stepDiColonna As Integer = 5
 
             Me.InitProgress()
 
-            pOffsetX = CSng((_dimensionX - _plotWidth) / 2)
-            pOffsetY = CSng((_dimensionY - _plotHeight) / 2)
+            pOffsetX = (_dimensionX - _plotWidth) / 2
+            pOffsetY = (_dimensionY - _plotHeight) / 2
 
             'rettangolo bussola
             penGrid = New Pen(Me.ColorGrid, 0.5)
@@ -72,7 +72,7 @@ Namespace Bradaza.Controls
             penGrid.Dispose()
             penGrid = New Pen(Me.ColorFontGrid, 0.5)
 
-            For nAspect = 1 To CInt(_plotWidth / stepDiVotrey)
+            For nColonna = 1 To CInt(_plotWidth / stepDiColonna)
                 Me.StepProgress()
 
                 If Me.pAnnulla Then Exit For
@@ -99,10 +99,10 @@ Namespace Bradaza.Controls
 
                 If somma = 0 Then
                 Else
-                    pointA.X = CInt(pOffsetX + nAspect * stepDiVotrey - stepDiVotrey)
+                    pointA.X = CInt(pOffsetX + nColonna * stepDiColonna - stepDiColonna)
                     pointA.Y = CInt(pOffsetY + _plotHeight / 2)
                     pointB.Y = CInt(pointA.Y - somma)
-                    pointB.X = CInt(pointA.X + stepDiVotrey)
+                    pointB.X = CInt(pointA.X + stepDiColonna)
 
                     If somma > 0 Then
                         Me.DrawGradient(graphicDraw, pointA, pointB, Color.DarkGreen, Color.LightYellow, LinearGradientMode.Vertical, Me.ColorFontGrid)
@@ -112,22 +112,21 @@ Namespace Bradaza.Controls
 
                 End If
 
-                dataDay1 = dataDay
-                dataDay = dataDay.AddMinutes(pSecStep * stepDiVotrey)
+                dataDay = dataDay.AddMinutes(pSecStep * stepDiColonna)
             Next
 
             penGrid.Dispose()
             penGrid = New Pen(Me.ColorFontGrid, 0.5)
-            graphicDraw.DrawLine(penGrid, stepDiVotrey, CInt(_dimensionY / 2), CInt(_dimensionX - stepDiVotrey), CInt(_dimensionY / 2))
+            graphicDraw.DrawLine(penGrid, stepDiColonna, CInt(_dimensionY / 2), CInt(_dimensionX - stepDiColonna), CInt(_dimensionY / 2))
             penGrid.Dispose()
 
             'intestazione (inizio e fine)
             font1 = New System.Drawing.Font("Arial", 12)
-            coloro = New SolidBrush(Me.ColorFontGrid)
+            pennello = New SolidBrush(Me.ColorFontGrid)
             intestazione = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & dataDay0.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & dataDay.ToString
-            Me.DrawTextInBox(graphicDraw, intestazione, font1, coloro, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))
-            DirectCast(font1, Font).Dispose()
-            DirectCast(coloro, SolidBrush).Dispose()
+            Me.DrawTextInBox(graphicDraw, intestazione, font1, pennello, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))
+            font1.Dispose()
+            pennello.Dispose()
 
             Me.EndProgress()
 

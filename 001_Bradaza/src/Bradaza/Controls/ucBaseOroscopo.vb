@@ -16,7 +16,7 @@ Partial Public Class ucBaseOroscopo
     Friend Const DefaultFontName As String = "Arial"
     Friend Const SymbolScale As Double = 0.83
 
-    Friend _zoomRatio As Double = Math.PI / 180
+    Friend _radiansPerDegree As Double = Math.PI / 180
     Friend _zoomValue As Integer = 100
     Friend _rotationAngle As Integer
     Friend _origin As Point
@@ -31,8 +31,8 @@ Partial Public Class ucBaseOroscopo
     Friend _signCharts As Dictionary(Of EnumDef.Signs, Bradaza.Common.CSignChart)
     Friend _planetCharts As Dictionary(Of EnumDef.Planet, Bradaza.Common.CPlanetChart)
     Friend _secondaryPlanetCharts As Dictionary(Of EnumDef.Planet, Bradaza.Common.CPlanetChart)
-    Friend _houseCharts As Dictionary(Of EnumDef.Planet, Bradaza.Common.CHouseChart)
-    Friend _secondaryHouseCharts As Dictionary(Of EnumDef.Planet, Bradaza.Common.CHouseChart)
+    Friend _houseCharts As Dictionary(Of Integer, Bradaza.Common.CHouseChart)
+    Friend _secondaryHouseCharts As Dictionary(Of Integer, Bradaza.Common.CHouseChart)
     Friend _planetOrder As Integer()
     Friend _inverseTransform As Drawing2D.Matrix
     Public ColorBackground As System.Drawing.Color
@@ -158,9 +158,6 @@ Partial Public Class ucBaseOroscopo
         ImageBox.Invalidate()
     End Sub
 
-    Friend Function ToFloat(ByVal f As Double) As Single
-        Return CSng(f * 1)
-    End Function
     Friend Function CreateFont(ByVal f As Single, Optional ByVal bold As Boolean = False) As Font
         If bold Then
             Return New Font(TextCodec.DecodeBase64Unicode("QQBiAHMAQQBzAHQAcgBvAA=="), f, FontStyle.Bold)
@@ -294,8 +291,8 @@ Partial Public Class ucBaseOroscopo
         _inverseTransform = gr.Transform()
         _inverseTransform.Invert()
     End Sub
-    Protected Function ValueInSegment(ByVal Value As Single, ByVal a As Single, ByVal b As Single) As Object
-        Dim ret As Object = False
+    Protected Function ValueInSegment(ByVal Value As Single, ByVal a As Single, ByVal b As Single) As Boolean
+        Dim ret As Boolean = False
         If b > a Then
             If (Value >= a) And (Value <= b) Then
                 ret = True
@@ -418,14 +415,14 @@ Partial Public Class ucBaseOroscopo
         Dim width As Single = inputImg.Width
         Dim height As Single = inputImg.Height
 
-        ' Create a pieces array to hold the corners of the rotated image.
+        ' Create a points array to hold the corners of the rotated image.
         Dim pts(3) As Point
         pts(0) = New Point(0, 0)
         pts(1) = New Point(width, 0)
         pts(2) = New Point(0, height)
         pts(3) = New Point(width, height)
 
-        ' Center the pieces array at the origin.
+        ' Center the points array at the origin.
         Dim centerX As Single = width / 2
         Dim centerY As Single = height / 2
         Dim i As Long
@@ -437,7 +434,7 @@ Partial Public Class ucBaseOroscopo
             pts(i).Y = pts(i).Y - centerY
         Next i
 
-        ' Rotate the pieces of the array.
+        ' Rotate the points of the array.
         Dim theta As Single = angle * Math.PI / 180.0
         Dim sin_theta As Single = Math.Sin(theta)
         Dim cos_theta As Single = Math.Cos(theta)
@@ -449,7 +446,7 @@ Partial Public Class ucBaseOroscopo
         Next i
 
         ' Translate so X >= 0 and Y >= 0
-        ' for all transformed pieces of the pieces array.
+        ' for all transformed points of the points array.
         Dim xmin As Single = pts(0).X
         Dim ymin As Single = pts(0).Y
         For i = 1 To 3

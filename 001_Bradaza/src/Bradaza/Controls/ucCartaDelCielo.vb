@@ -26,22 +26,22 @@ Partial Public Class ucCartaDelCielo
         DrawCircle(g, _chartRadius, GG)
 
         If IsDoubleChart() Then
-            DrawCircle(g, _chartRadius - ToFloat(40), GG)
-            DrawCircle(g, _chartRadius - ToFloat(100), GG)
-            DrawCircle(g, _chartRadius - ToFloat(135), GG)
+            DrawCircle(g, _chartRadius - 40, GG)
+            DrawCircle(g, _chartRadius - 100, GG)
+            DrawCircle(g, _chartRadius - 135, GG)
 
-            DrawCircle(g, _chartRadius - ToFloat(145), GG)
+            DrawCircle(g, _chartRadius - 145, GG)
             ' Ticks run outward from r by at most 9, so they stay inside the 10-wide band up to
             ' the next ring (135 double, 90 single).
-            x = ToFloat(145)
+            x = 145
         Else
-            DrawCircle(g, _chartRadius - ToFloat(60), GG)
-            DrawCircle(g, _chartRadius - ToFloat(90), P)
-            DrawCircle(g, _chartRadius - ToFloat(100), P)
-            x = ToFloat(100)
+            DrawCircle(g, _chartRadius - 60, GG)
+            DrawCircle(g, _chartRadius - 90, P)
+            DrawCircle(g, _chartRadius - 100, P)
+            x = 100
         End If
-        DrawLine(g, _centerX - ToFloat(10), _centerY, _centerX + ToFloat(10), _centerY, GG)
-        DrawLine(g, _centerX, _centerY - ToFloat(10), _centerX, _centerY + ToFloat(10), GG)
+        DrawLine(g, _centerX - 10, _centerY, _centerX + 10, _centerY, GG)
+        DrawLine(g, _centerX, _centerY - 10, _centerX, _centerY + 10, GG)
 
         r = _chartRadius - x
 
@@ -49,18 +49,18 @@ Partial Public Class ucCartaDelCielo
 
         Dim h As Integer
         ' n steps by 2 from 0 to 360 inclusive, giving 181 ticks, and every multiple of 10 gets
-        ' the long tick. Math.Cos and Math.Sin take radians, so _zoomRatio must turn n into
+        ' the long tick. Math.Cos and Math.Sin take radians, so _radiansPerDegree must turn n into
         ' radians.
         While n <= 360
-            h = ToFloat(5)
+            h = 5
             If (n Mod 10) = 0 Then
-                h = ToFloat(9)
+                h = 9
             End If
             ' At n = 0 the angle is 0 either way, and the length 9 equals h there.
             If n = 0 Then
-                DrawLine(g, _centerX + Math.Cos(n) * r, _centerY + Math.Sin(n) * r, _centerX + Math.Cos(n) * (r + ToFloat(9)), _centerY + Math.Sin(n) * (r + ToFloat(9)), P)
+                DrawLine(g, _centerX + Math.Cos(n) * r, _centerY + Math.Sin(n) * r, _centerX + Math.Cos(n) * (r + 9), _centerY + Math.Sin(n) * (r + 9), P)
             Else
-                DrawLine(g, _centerX + Math.Cos(_zoomRatio * n) * r, _centerY + Math.Sin(_zoomRatio * n) * r, _centerX + Math.Cos(_zoomRatio * n) * (r + h), _centerY + Math.Sin(_zoomRatio * n) * (r + h), P)
+                DrawLine(g, _centerX + Math.Cos(_radiansPerDegree * n) * r, _centerY + Math.Sin(_radiansPerDegree * n) * r, _centerX + Math.Cos(_radiansPerDegree * n) * (r + h), _centerY + Math.Sin(_radiansPerDegree * n) * (r + h), P)
             End If
             n += 2
         End While
@@ -95,12 +95,12 @@ Partial Public Class ucCartaDelCielo
             Case TipoOroscopo.TransitoNatale, TipoOroscopo.Natale
                 ' The dictionaries filled here are read later by DrawAspects, DrawPlanets and
                 ' GetMouseClick, so this call comes first.
-                DisegnaPianeti(g, ToFloat(1), _horoscope.Planets, _planetCharts)
+                DisegnaPianeti(g, 1, _horoscope.Planets, _planetCharts)
                 ' This shares the same dictionary instance, so hit-testing on the secondary set
                 ' finds the primary planets.
                 _secondaryPlanetCharts = _planetCharts
                 DrawCircleChart(g)
-                DisegnaCuspidi(g, ToFloat(60), _horoscope.Houses, SymbolScale, _houseCharts)
+                DisegnaCuspidi(g, 60, _horoscope.Houses, SymbolScale, _houseCharts)
 
                 DisegnaGradi(g)
 
@@ -110,18 +110,18 @@ Partial Public Class ucCartaDelCielo
 
             Case TipoOroscopo.Sinastia, TipoOroscopo.Composito
 
-                DisegnaPianeti(g, ToFloat(108), _horoscope.Planets, _planetCharts)
-                DisegnaPianeti(g, ToFloat(8), _horoscope.Planets2, _secondaryPlanetCharts)
+                DisegnaPianeti(g, 108, _horoscope.Planets, _planetCharts)
+                DisegnaPianeti(g, 8, _horoscope.Planets2, _secondaryPlanetCharts)
                 DrawCircleChart(g)
 
                 ' Synastry draws only the first house set. Composite also draws the second set
                 ' outermost, which is why GetMouseClick checks _secondaryHouseCharts only in
                 ' composite mode.
                 If _horoscope.Mode = TipoOroscopo.Sinastia Then
-                    DisegnaCuspidi(g, ToFloat(105), _horoscope.Houses, 0.85, _houseCharts)
+                    DisegnaCuspidi(g, 105, _horoscope.Houses, 0.85, _houseCharts)
                 Else
-                    DisegnaCuspidi(g, ToFloat(0), _horoscope.Houses2, 1.08, _secondaryHouseCharts)
-                    DisegnaCuspidi(g, ToFloat(100), _horoscope.Houses, 0.85, _houseCharts)
+                    DisegnaCuspidi(g, 0, _horoscope.Houses2, 1.08, _secondaryHouseCharts)
+                    DisegnaCuspidi(g, 100, _horoscope.Houses, 0.85, _houseCharts)
 
                 End If
 
@@ -151,7 +151,7 @@ Partial Public Class ucCartaDelCielo
             RaiseHtmlClick(pt)
         End If
     End Sub
-    Private Sub GetClickCasa(ByVal c As Integer, ByRef CJ As Dictionary(Of Bradaza.Common.EnumDef.Planet, Bradaza.Common.CHouseChart))
+    Private Sub GetClickCasa(ByVal c As Integer, ByRef CJ As Dictionary(Of Integer, Bradaza.Common.CHouseChart))
         Dim pt As HTMLElement
         If c > 0 Then
             pt = New HTMLElement(HTMLElemntType.ClickHouse, TextCodec.DecodeBase64Unicode("MQA="), CJ.Item(c).HouseData.House)
@@ -245,16 +245,16 @@ Partial Public Class ucCartaDelCielo
                     p2 = GetClickAspect(_planetCharts, _secondaryPlanetCharts, p.X, p.Y)
             End Select
             If p2 = 0 Then
-                p2 = GetGradi(_planetCharts, p.X, p.Y)
+                p2 = GetPianeta(_planetCharts, p.X, p.Y)
                 If p2 = 0 And IsDoubleChart() Then
-                    p2 = GetGradi(_secondaryPlanetCharts, p.X, p.Y)
+                    p2 = GetPianeta(_secondaryPlanetCharts, p.X, p.Y)
                 End If
             End If
 
             If p2 = 0 Then
-                p2 = GetSign(_houseCharts, p.X, p.Y)
+                p2 = GetCasa(_houseCharts, p.X, p.Y)
                 If p2 = 0 And _horoscope.Mode = TipoOroscopo.Composito Then
-                    p2 = GetSign(_secondaryHouseCharts, p.X, p.Y)
+                    p2 = GetCasa(_secondaryHouseCharts, p.X, p.Y)
                 End If
             End If
             If p2 = 0 Then

@@ -7,7 +7,7 @@ Namespace Bradaza.Controls
     Public Class ucTransiti
         Inherits ucBaseOroscopo
 
-#Region "Emun"
+#Region "Enum"
         Public Enum TipoPasso
             Giornaliero
             Settimanale
@@ -229,14 +229,14 @@ Namespace Bradaza.Controls
             End If
             'disegna testo intestazione
 
-            Dim pennello As Object
-            Dim carattere As Object
+            Dim pennello As SolidBrush
+            Dim carattere As Font
             carattere = New Font(TextCodec.DecodeBase64Unicode("pGF2ftVSV23NfgYuu2nR"), 12)
             pennello = New SolidBrush(ColorFontGrid)
             s = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & datatmp.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & corrente.ToString
             DrawTextInBox(g, s, carattere, pennello, New Point, _dimensionX, pOffsetY)
-            DirectCast(carattere, Font).Dispose()
-            DirectCast(pennello, SolidBrush).Dispose()
+            carattere.Dispose()
+            pennello.Dispose()
 
             EndProgress()
         End Sub
@@ -248,7 +248,7 @@ Namespace Bradaza.Controls
 
 #Region "Private Membro"
 
-        Private Function DisegnaSegniVerticali(ByVal pt As PointF) As String
+        Private Function FindSign(ByVal pt As PointF) As String
             Dim list_num As Integer = 0
             list_num = Int((pt.Y - pOffsetY) / 30) + 1
 
@@ -263,10 +263,10 @@ Namespace Bradaza.Controls
         End Function
 
         Private Sub DrawHouses(ByRef g As Graphics, ByRef H As Dictionary(Of Integer, CHouseData), ByVal allineamento As HouseLabelAlignment)
-            Dim pennello As Object
+            Dim pennello As SolidBrush
             Dim casa As CHouseData
             Dim larghezza As Integer
-            Dim carattere As Object = New Font(TextCodec.DecodeBase64Unicode(""), 12)
+            Dim carattere As New Font(TextCodec.DecodeBase64Unicode(""), 12)
             pennello = New SolidBrush(ColorFontGrid)
             Dim penna As New Pen(Color.FromArgb(CanaleAlpha, ColorFontGrid), 0.5)
             larghezza = _plotWidth + pOffsetX
@@ -289,14 +289,14 @@ Namespace Bradaza.Controls
             Next
 
             penna.Dispose()
-            DirectCast(carattere, Font).Dispose()
+            carattere.Dispose()
             CallByName(pennello, TextCodec.DecodeBase64Unicode("RABpAHMAcABvAHMAZQA="), CallType.Method)
         End Sub
 
         Private Sub DrawSeparator(ByRef g As Graphics, ByVal allineamento As HouseLabelAlignment, ByVal conSimboli As Boolean)
             Dim pennello As SolidBrush
             Dim larghezza As Integer
-            Dim carattere As Object = New Font(TextCodec.DecodeBase64Unicode("QQBzAHQAcgBvAA=="), 14)
+            Dim carattere As New Font(TextCodec.DecodeBase64Unicode("QQBzAHQAcgBvAA=="), 14)
             Dim penna As New Pen(Color.FromArgb(CanaleAlpha, ColorFontGrid), 0.5)
             Dim ptsegno As New Point
             Dim ptlinea As New Point
@@ -331,7 +331,7 @@ Namespace Bradaza.Controls
             End If
 
             penna.Dispose()
-            DirectCast(carattere, Font).Dispose()
+            carattere.Dispose()
         End Sub
 
 #End Region
@@ -405,7 +405,7 @@ Namespace Bradaza.Controls
 
                     s = TextCodec.DecodeBase64Unicode("RwByAGEAZABpACAAPABiAD4A") & (New CSessagesimale(gradi)).GradiString & TextCodec.DecodeBase64Unicode("PAAvAGIAPgA=")
                     s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA8AGIAcgA+AA==") & FindDate(pt)
-                    s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA8AGIAcgA+AA==") & DisegnaSegniVerticali(pt)
+                    s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA8AGIAcgA+AA==") & FindSign(pt)
                     s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA=")
                     If s <> "" Then
                         s = s & TextCodec.DecodeBase64Unicode("PABiAHIAPgA=")
