@@ -6,8 +6,7 @@ Public Class Argomenti
     Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
 
     Private Shared Function GetImageName(ByVal Argomento As EnumDef.ArgumentType) As String
-        Dim output As String = (Argomento.ToString & ".png").ToLower
-        Return output
+        Return (Argomento.ToString & ".png").ToLower
     End Function
 
     Public Sub New()
@@ -26,10 +25,7 @@ Public Class Argomenti
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(Argomento))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(Argomento))
 
     End Function
     Private Sub FillImageListColInList()

@@ -6,8 +6,7 @@ Public Class Aspetti
     Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
 
     Private Shared Function GetImageName(ByVal Aspetto As EnumDef.Aspects) As String
-        Dim output As String = (Aspetto.ToString & ".png").ToLower
-        Return output
+        Return (Aspetto.ToString & ".png").ToLower
     End Function
 
     Public Sub New()
@@ -26,10 +25,7 @@ Public Class Aspetti
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(Aspetto))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(Aspetto))
 
     End Function
     Private Sub FillImageListColInList()

@@ -6,8 +6,7 @@ Public Class CaseO
     Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
 
     Private Shared Function GetImageName(ByVal Casa As Integer) As String
-        Dim output As String = ("casa" & Casa.ToString & ".png").ToLower
-        Return output
+        Return ("casa" & Casa.ToString & ".png").ToLower
     End Function
 
     Public Sub New()
@@ -26,10 +25,7 @@ Public Class CaseO
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(Casa))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(Casa))
 
     End Function
     Private Sub FillImageListColInList()

@@ -6,8 +6,7 @@ Public Class Pianeti
     Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
 
     Private Shared Function GetImageName(ByVal Pianeta As EnumDef.Planet) As String
-        Dim output As String = (Pianeta.ToString & ".png").ToLower
-        Return output
+        Return (Pianeta.ToString & ".png").ToLower
     End Function
 
     Public Sub New()
@@ -26,10 +25,7 @@ Public Class Pianeti
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(Pianeta))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(Pianeta))
 
     End Function
     Private Sub FillImageListColInList()

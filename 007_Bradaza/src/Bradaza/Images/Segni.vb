@@ -12,19 +12,16 @@ Public Class Segni
         Else
             est = ".png"
         End If
-        Dim output As String = (Segno.ToString & est).ToLower
-        Return output
+        Return (Segno.ToString & est).ToLower
     End Function
 
     Private Shared Function GetKeyName(ByVal Segno As EnumDef.Signs, ByVal size As ImageSize) As String
-        Dim output As String = size.ToString & GetImageName(Segno, size)
-        Return output
+        Return size.ToString & GetImageName(Segno, size)
     End Function
 
     Public Shared Function ImageFilePath(ByVal Segno As EnumDef.Signs, ByVal size As ImageSize) As String
         Dim str As String = IO.Path.GetTempPath
-        Dim output As String = IO.Path.Combine(str, Segni.GetKeyName(Segno, size))
-        Return output
+        Return IO.Path.Combine(str, Segni.GetKeyName(Segno, size))
     End Function
 
     Public Sub New()
@@ -43,10 +40,7 @@ Public Class Segni
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(Segno, size))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(Segno, size))
 
     End Function
     Private Sub FillImageListColInList()

@@ -5,22 +5,19 @@ Public Class Varie
 
     Private _imageCollectionList As New Dictionary(Of ImageSize, ImageList)
 
-    Private Shared Function GetImageName(ByVal Segno As VarieImages) As String
+    Private Shared Function GetImageName(ByVal tipo As VarieImages) As String
         Dim est As String
         est = ".png"
-        Dim output As String = (Segno.ToString & est).ToLower
-        Return output
+        Return (tipo.ToString & est).ToLower
     End Function
 
-    Private Shared Function GetKeyName(ByVal Segno As VarieImages, ByVal size As ImageSize) As String
-        Dim output As String = size.ToString & GetImageName(Segno)
-        Return output
+    Private Shared Function GetKeyName(ByVal tipo As VarieImages, ByVal size As ImageSize) As String
+        Return size.ToString & GetImageName(tipo)
     End Function
 
     Public Shared Function ImageFilePath(ByVal o As VarieImages, ByVal size As ImageSize) As String
         Dim str As String = IO.Path.GetTempPath
-        Dim output As String = IO.Path.Combine(str, GetKeyName(o, size))
-        Return output
+        Return IO.Path.Combine(str, GetKeyName(o, size))
     End Function
 
     Public Sub New()
@@ -39,10 +36,7 @@ Public Class Varie
         End If
 
 
-        Dim output As Image = _
-            _imageCollectionList.Item(size).Images.Item(GetImageName(tipo))
-
-        Return output
+        Return _imageCollectionList.Item(size).Images.Item(GetImageName(tipo))
 
     End Function
     Private Sub FillImageListColInList()
