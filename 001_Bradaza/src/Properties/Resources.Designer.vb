@@ -7,7 +7,7 @@ Namespace Properties
     <DebuggerNonUserCode()>
     <HideModuleName()>
     <GeneratedCode("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0")>
-    Friend Module Resources2
+    Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
         Private resourceCulture As CultureInfo
@@ -16,7 +16,7 @@ Namespace Properties
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As New Global.System.Resources.ResourceManager(TextCodec.DecodeBase64Unicode("QQBzAHQAcgBhAC4AQwBvAG4AdAByAG8AbABzAC4AUgBlAHMAbwB1AHIAYwBlAHMA"), GetType(Resources2).Assembly)
+                    Dim temp As New Global.System.Resources.ResourceManager(TextCodec.DecodeBase64Unicode("QQBzAHQAcgBhAC4AQwBvAG4AdAByAG8AbABzAC4AUgBlAHMAbwB1AHIAYwBlAHMA"), GetType(Resources).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
