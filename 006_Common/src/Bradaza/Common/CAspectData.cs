@@ -53,13 +53,12 @@ namespace Bradaza.Common
 			do
 			{
 				Houses[i].Power = 0d;
-				i = checked((int) (i + 1));
+				i++;
 			} while(i <= 12);
 
-			for(i = 1; i <= Planets.Count; i = checked((int) (i + 1)))
+			for(i = 1; i <= Planets.Count; i++)
 			{
-				for(int j = checked((int) (i + 1)); j <= Planets.Count; j = checked((int) (j + 
-					1)))
+				for(int j = i + 1; j <= Planets.Count; j++)
 				{
 					//'O: relazione non appartenente al dataFrame Karmico
 					//'O: relazione appartenente al dataFrame Karmico
@@ -141,12 +140,12 @@ namespace Bradaza.Common
 			do
 			{
 				Houses[i].Power = 0d;
-				i = checked((int) (i + 1));
+				i++;
 			} while(i <= 12);
 
-			for(i = 1; i <= Planets1.Count; i = checked((int) (i + 1)))
+			for(i = 1; i <= Planets1.Count; i++)
 			{
-				for(int j = 1; j <= Planets2.Count; j = checked((int) (j + 1)))
+				for(int j = 1; j <= Planets2.Count; j++)
 				{
 					if(IsRelationAllowed(ref Planets1[(Bradaza.Common.EnumDef.Planet) i].Planet, ref 
 						Planets2[(Bradaza.Common.EnumDef.Planet) j].Planet))
@@ -171,7 +170,6 @@ namespace Bradaza.Common
 
 		private float GetEffect()
 		{
-			float functionReturnValue = 0f;
 			//'Qui c'è la solita manfrina:
 			//'in questo modo esprimiamo l'effetto degli aspetti: negativo,
 			//'positivo o incerto (ricorrendo ad un segno e usando i numeri)
@@ -283,7 +281,7 @@ namespace Bradaza.Common
 					case Bradaza.Common.EnumDef.Planet.Plutone:
 						return -1f;
 					default:
-						return functionReturnValue;
+						return 0f;
 				}
 			}
 
@@ -305,10 +303,9 @@ namespace Bradaza.Common
 			Bradaza.Common.EnumDef.Tolleranza Tolleranza, ref Dictionary<int, 
 			CAspectData> Aspects, ref Dictionary<int, CHouseData> Houses)
 		{
-			CAspectData functionReturnValue = null;
 			double TollaQui;
 
-			for(int i = 1; i <= Env.AspectsInfo.Count; i = checked((int) (i + 1)))
+			for(int i = 1; i <= Env.AspectsInfo.Count; i++)
 			{
 				//' Check up if the aspect is close to the right aspect degree.
 				//' The first matching aspect is taken.
@@ -350,11 +347,10 @@ namespace Bradaza.Common
 					Planet2.InHouse.Power = Planet2.InHouse.Power + AspectAdd.Power;
 
 					Aspects.Add(checked (Aspects.Count + 1), AspectAdd);
-					functionReturnValue = AspectAdd;
-					break;
+					return AspectAdd;
 				}
 			}
-			return functionReturnValue;
+			return null;
 		}
 	}
 }

@@ -1,7 +1,5 @@
 using System.Collections.Generic;
 using Bradaza.Common.EnumDef;
-using System.Data.Common;
-using Generali = Bradaza.Common.Generali;
 using System.Drawing;
 
 

@@ -1,5 +1,4 @@
 using Bradaza.Common.EnumDef;
-using System.Data.Common;
 using System.Collections.Generic;
 
 
