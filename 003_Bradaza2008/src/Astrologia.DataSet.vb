@@ -575,20 +575,12 @@ Partial Public Class AstrologiaDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private _signToSignRowChanging As SignToSignRowChangeEventHandler
-        
-        Private _signToSignRowChanged As SignToSignRowChangeEventHandler
-        
-        Private _signToSignRowDeleting As SignToSignRowChangeEventHandler
-        
-        Private _signToSignRowDeleted As SignToSignRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
             Me.TableName = "SignToSign"
             Me.BeginInit
-            Me.InitializeSchema
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -612,7 +604,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitializeColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -529,9 +529,9 @@ Partial Public Class AstrologiaDataSet
         
         Private _sexCol As Global.System.Data.DataColumn
         
-        Private _signColumnField4 As Global.System.Data.DataColumn
+        Private _typeCol As Global.System.Data.DataColumn
         
-        Private _signColumnField5 As Global.System.Data.DataColumn
+        Private _visibleCol As Global.System.Data.DataColumn
         
         Private _attinenzeCol As Global.System.Data.DataColumn
         
@@ -555,15 +555,9 @@ Partial Public Class AstrologiaDataSet
         
         Private _fioriCol As Global.System.Data.DataColumn
         
-        Private _signColumnField6 As Global.System.Data.DataColumn
-        
         Private _metalliCol As Global.System.Data.DataColumn
         
-        Private _signColumnField7 As Global.System.Data.DataColumn
-        
         Private _essenzeCol As Global.System.Data.DataColumn
-        
-        Private _signColumnField8 As Global.System.Data.DataColumn
         
         Private _luoghiConnessiAlSegnoCol As Global.System.Data.DataColumn
         

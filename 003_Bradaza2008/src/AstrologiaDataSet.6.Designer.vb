@@ -21,14 +21,14 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property TypeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._signColumnField4
+                Return Me._typeCol
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property VisibleColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._signColumnField5
+                Return Me._visibleCol
             End Get
         End Property
         
@@ -270,8 +270,8 @@ Partial Public Class AstrologiaDataSet
             Me._symbolCol = MyBase.Columns(TextCodec.DecodeBase64String("UwB5AG0AYgBvAGwA"))
             Me._elementCol = MyBase.Columns(TextCodec.DecodeBase64String("RQBsAGUAbQBlAG4AdAA="))
             Me._sexCol = MyBase.Columns(TextCodec.DecodeBase64String("UwBlAHgA"))
-            Me._signColumnField4 = MyBase.Columns(TextCodec.DecodeBase64String("VAB5AHAAZQA="))
-            Me._signColumnField5 = MyBase.Columns(TextCodec.DecodeBase64String("VgBpAHMAaQBiAGwAZQA="))
+            Me._typeCol = MyBase.Columns(TextCodec.DecodeBase64String("VAB5AHAAZQA="))
+            Me._visibleCol = MyBase.Columns(TextCodec.DecodeBase64String("VgBpAHMAaQBiAGwAZQA="))
             Me._attinenzeCol = MyBase.Columns(TextCodec.DecodeBase64String("QQB0AHQAaQBuAGUAbgB6AGUA"))
             Me._caratteristichePositiveCol = MyBase.Columns(TextCodec.DecodeBase64String("QwBhAHIAYQB0AHQAZQByAGkAcwB0AGkAYwBoAGUAUABvAHMAaQB0AGkAdgBlAA=="))
             Me._caratteristicheNegativeCol = MyBase.Columns(TextCodec.DecodeBase64String("QwBhAHIAYQB0AHQAZQByAGkAcwB0AGkAYwBoAGUATgBlAGcAYQB0AGkAdgBlAA=="))
@@ -318,10 +318,10 @@ Partial Public Class AstrologiaDataSet
             MyBase.Columns.Add(Me._elementCol)
             Me._sexCol = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("UwBlAHgA"), GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._sexCol)
-            Me._signColumnField4 = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("VAB5AHAAZQA="), GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._signColumnField4)
-            Me._signColumnField5 = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("VgBpAHMAaQBiAGwAZQA="), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._signColumnField5)
+            Me._typeCol = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("VAB5AHAAZQA="), GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._typeCol)
+            Me._visibleCol = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("VgBpAHMAaQBiAGwAZQA="), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._visibleCol)
             Me._attinenzeCol = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("QQB0AHQAaQBuAGUAbgB6AGUA"), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._attinenzeCol)
             Me._caratteristichePositiveCol = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("QwBhAHIAYQB0AHQAZQByAGkAcwB0AGkAYwBoAGUAUABvAHMAaQB0AGkAdgBlAA=="), GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -74,7 +74,7 @@ Partial Public Class AstrologiaDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SignToSignDataTable = CType(MyBase.Clone,SignToSignDataTable)
-            cln.InitializeColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -84,14 +84,14 @@ Partial Public Class AstrologiaDataSet
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitializeColumns()
+        Friend Sub InitVars()
             Me._idSign1Column = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMQA="))
             Me._idSign2Column = MyBase.Columns(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMgA="))
             Me._descriptionColumn = MyBase.Columns(TextCodec.DecodeBase64String("RABlAHMAYwByAGkAcAB0AGkAbwBuAA=="))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitializeSchema()
+        Private Sub InitClass()
             Me._idSign1Column = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMQA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idSign1Column)
             Me._idSign2Column = New Global.System.Data.DataColumn(TextCodec.DecodeBase64String("SQBEAFMAaQBnAG4AMgA="), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)

@@ -38,21 +38,21 @@ Partial Public Class AstrologiaDataSet
 
     Private _oggettiGrid As OggettiGridDataTable
 
-    Private _firstRelation As Global.System.Data.DataRelation
+    Private _placePersonsRelation As Global.System.Data.DataRelation
 
-    Private _secondRelation As Global.System.Data.DataRelation
+    Private _sexPersonsRelation As Global.System.Data.DataRelation
 
     Private _signObjectInSignRelation As Global.System.Data.DataRelation
 
-    Private _fourthRelation As Global.System.Data.DataRelation
+    Private _signHouseInSignRelation As Global.System.Data.DataRelation
 
-    Private _fifthRelation As Global.System.Data.DataRelation
+    Private _sexSignSexualityRelation As Global.System.Data.DataRelation
 
     Private _signSignSexualityRelation As Global.System.Data.DataRelation
 
-    Private _seventhRelation As Global.System.Data.DataRelation
+    Private _signSignToSignIDSign2Relation As Global.System.Data.DataRelation
 
-    Private _eighthRelation As Global.System.Data.DataRelation
+    Private _signSignToSignIDSign1Relation As Global.System.Data.DataRelation
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -423,7 +423,7 @@ Partial Public Class AstrologiaDataSet
         Me._signToSign = CType(MyBase.Tables("SignToSign"), SignToSignDataTable)
         If (initTable = True) Then
             If (Not (Me._signToSign) Is Nothing) Then
-                Me._signToSign.InitializeColumns()
+                Me._signToSign.InitVars()
             End If
         End If
         Me._interpretazioniGrid = CType(MyBase.Tables(TextCodec.DecodeBase64String("SQBuAHQAZQByAHAAcgBlAHQAYQB6AGkAbwBuAGkARwByAGkAZAA=")), InterpretazioniGridDataTable)
@@ -438,14 +438,14 @@ Partial Public Class AstrologiaDataSet
                 Me._oggettiGrid.InitVars()
             End If
         End If
-        Me._firstRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADYALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._secondRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADcALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
+        Me._placePersonsRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADYALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
+        Me._sexPersonsRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADcALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
         Me._signObjectInSignRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADkALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._fourthRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADgALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._fifthRelation = Me.Relations("FK_SignSexuality_Sex")
+        Me._signHouseInSignRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEADgALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
+        Me._sexSignSexualityRelation = Me.Relations("FK_SignSexuality_Sex")
         Me._signSignSexualityRelation = Me.Relations("FKSignsignSexualityZODSign")
-        Me._seventhRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEEALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
-        Me._eighthRelation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEIALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
+        Me._signSignToSignIDSign2Relation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEEALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
+        Me._signSignToSignIDSign1Relation = Me.Relations(TextCodec.DecodeBase64String("ewBCADEARgA2AEMAMABEAEIALQBEADIAOAA4AC0AMQAxAEQAMwAtAEEAMgA5ADMALQAwADAAMQAwADUAQQAxAEYAOQBCADgAQQB9AA=="))
     End Sub
 
 End Class

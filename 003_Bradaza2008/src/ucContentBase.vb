@@ -167,7 +167,7 @@ Public Class ucContentBase
             Next
             Environment.ResumeLayout()
             ' Render Parts (Highlights.... so on)
-            CType(Environment.ArgumentsInfo(Bradaza.Common.EnumDef.ArgumentType.Nodes), Bradaza.Common.CArgumentInfo).Visible = CType(Environment.ArgumentsInfo(Bradaza.Common.EnumDef.ArgumentType.Nodes), Bradaza.Common.CArgumentInfo).Visible
+            Environment.ArgumentsInfo(Bradaza.Common.EnumDef.ArgumentType.Nodes).Visible = Environment.ArgumentsInfo(Bradaza.Common.EnumDef.ArgumentType.Nodes).Visible
         Else
             DirectCast(e.Command.Tag, Bradaza.Common.CArgumentInfo).Visible = Not CType(e.Command, Janus.Windows.Ribbon.ButtonCommand).Checked
         End If
@@ -182,7 +182,7 @@ Public Class ucContentBase
             Next
             Environment.ResumeLayout()
             ' Render Parts (Highlights.... so on)
-            CType(Environment.AspectsInfo(Bradaza.Common.EnumDef.Aspects.Opposizione), Bradaza.Common.CAspectInfo).Visible = CType(Environment.AspectsInfo(Bradaza.Common.EnumDef.Aspects.Opposizione), Bradaza.Common.CAspectInfo).Visible
+            Environment.AspectsInfo(Bradaza.Common.EnumDef.Aspects.Opposizione).Visible = Environment.AspectsInfo(Bradaza.Common.EnumDef.Aspects.Opposizione).Visible
         Else
             CType(e.Command.Tag, Bradaza.Common.CAspectInfo).Visible = Not CType(e.Command, Janus.Windows.Ribbon.ButtonCommand).Checked
         End If
@@ -279,7 +279,7 @@ Public Class ucContentBase
             Next
             Environment.ResumeLayout()
             ' Render Parts (Highlights.... so on)
-            CType(Environment.PlanetsInfo(Bradaza.Common.EnumDef.Planet.PuntoDellaFortuna), Bradaza.Common.CPlanetInfo).Visible = CType(Environment.PlanetsInfo(Bradaza.Common.EnumDef.Planet.PuntoDellaFortuna), Bradaza.Common.CPlanetInfo).Visible
+            Environment.PlanetsInfo(Bradaza.Common.EnumDef.Planet.PuntoDellaFortuna).Visible = Environment.PlanetsInfo(Bradaza.Common.EnumDef.Planet.PuntoDellaFortuna).Visible
         Else
             CType(e.Command.Tag, Bradaza.Common.CPlanetInfo).Visible = Not CType(e.Command, Janus.Windows.Ribbon.ButtonCommand).Checked
         End If
@@ -296,7 +296,7 @@ Public Class ucContentBase
             Next
             Environment.ResumeLayout()
             ' Render Parts (Highlights.... so on)
-            CType(Environment.SignsInfo(Bradaza.Common.EnumDef.Signs.Libra), Bradaza.Common.CSignInfo).Visible = CType(Environment.SignsInfo(Bradaza.Common.EnumDef.Signs.Libra), Bradaza.Common.CSignInfo).Visible
+            Environment.SignsInfo(Bradaza.Common.EnumDef.Signs.Libra).Visible = Environment.SignsInfo(Bradaza.Common.EnumDef.Signs.Libra).Visible
         Else
             CType(e.Command.Tag, Bradaza.Common.CSignInfo).Visible = Not CType(e.Command, Janus.Windows.Ribbon.ButtonCommand).Checked
         End If
@@ -307,8 +307,6 @@ Public Class ucContentBase
             Dim showAll As Boolean = (e.Command.Tag = TextCodec.DecodeBase64String("VAA="))
             Environment.SuspendLayout()
             For Each button As Janus.Windows.Ribbon.ButtonCommand In houseButtons.Values
-                Dim houseInfo As Bradaza.Common.CHouseInfo = DirectCast(button.Tag, Bradaza.Common.CHouseInfo)
-
                 button.Checked = Not showAll
                 If DirectCast(button.Tag, Bradaza.Common.CHouseInfo).Visible <> showAll Then
                     DirectCast(button.Tag, Bradaza.Common.CHouseInfo).Visible = showAll
@@ -316,7 +314,7 @@ Public Class ucContentBase
             Next
             Environment.ResumeLayout()
             ' Render Parts (Highlights.... so on)
-            CType(Environment.HousesInfo(1), Bradaza.Common.CHouseInfo).Visible = CType(Environment.HousesInfo(1), Bradaza.Common.CHouseInfo).Visible
+            Environment.HousesInfo(1).Visible = Environment.HousesInfo(1).Visible
         Else
             CType(e.Command.Tag, Bradaza.Common.CHouseInfo).Visible = Not CType(e.Command, Janus.Windows.Ribbon.ButtonCommand).Checked
         End If
