@@ -121,7 +121,7 @@ Namespace Bradaza.Controls
             penGrid.Dispose()
 
             'intestazione (inizio e fine)
-            font1 = New System.Drawing.Font("Arial", 12)
+            font1 = New System.Drawing.Font(DefaultFontName, 12)
             pennello = New SolidBrush(Me.ColorFontGrid)
             intestazione = TextCodec.DecodeBase64Unicode("SQBuAGkAegBpAG8AOgAgAA==") & dataDay0.ToString & TextCodec.DecodeBase64Unicode("IAAtACAARgBpAG4AZQA6AA==") & dataDay.ToString
             Me.DrawTextInBox(graphicDraw, intestazione, font1, pennello, New Point(0, 0), CInt(_dimensionX), CInt(pOffsetY))

@@ -168,14 +168,11 @@ Partial Public Class ucBaseOroscopo
         Return CInt(Math.Round(v))
     End Function
     Friend Function ToPoint(ByRef pV As PointF) As Point
-        Dim p As Point
-        p = New Point(RoundToInt(pV.X), RoundToInt(pV.Y))
-        Return p
+        Return New Point(RoundToInt(pV.X), RoundToInt(pV.Y))
     End Function
 
     Friend Function GetCircleBounds(ByVal ray As Double) As System.Drawing.Rectangle
-        Dim rect As New Rectangle(RoundToInt(_centerX - ray), RoundToInt(_centerY - ray), RoundToInt(ray * 2), RoundToInt(ray * 2))
-        Return rect
+        Return New Rectangle(RoundToInt(_centerX - ray), RoundToInt(_centerY - ray), RoundToInt(ray * 2), RoundToInt(ray * 2))
     End Function
 
     Friend Sub DrawCircle(ByRef gr As Graphics, ByVal ray As Double, ByRef myPen As Pen)

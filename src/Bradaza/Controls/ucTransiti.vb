@@ -203,7 +203,7 @@ Namespace Bradaza.Controls
 
                         End If
 
-                        penna = New Pen(dic(indice).Planet.Colore, 1)
+                        penna = New Pen(dic(indice).Planet.Colore, DefaultLineWidth)
                         g.DrawLine(penna, ptprecorr, ptcor)
                         penna.Dispose()
 
