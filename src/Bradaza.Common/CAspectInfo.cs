@@ -22,33 +22,33 @@ namespace Bradaza.Common
         {
             Dictionary<Aspects, CAspectInfo> functionReturnValue = default;
 
-            Absolute.Reader ad = new Absolute.Reader();
+            Absolute.Reader rdr = new Absolute.Reader();
             functionReturnValue = new Dictionary<Aspects, CAspectInfo>();
             try
             {
-                ad.Open();
-                ad.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEEAcwBwAGUAYwB0AHMA"));
-                while (ad.Read())
+                rdr.Open();
+                rdr.OpenQuery(StringHelpers.FromBase64Unicode("UwBFAEwARQBDAFQAIAAqACAARgBSAE8ATQAgAEEAcwBwAGUAYwB0AHMA"));
+                while (rdr.Read())
                 {
-                    var pi = new CAspectInfo();
-                    pi.ID = (Aspects)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEEAcwBwAGUAYwB0AA==")));
-                    pi.Name = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
-                    pi.Description = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
-                    pi.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("QgBvAHIAbgBUAG8AbABsAGUAcgBhAG4AYwBlAA==")));
-                    pi.DailyTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("RABhAGkAbAB5AFQAbwBsAGwAZQByAGEAbgBjAGUA")));
-                    pi.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RABlAGcAcgBlAGUAcwA=")));
-                    pi.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(ad.GetNumber(StringHelpers.FromBase64Unicode("UABvAHcAZQByAA==")));
-                    pi.Effetto = (Effetto)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetString(StringHelpers.FromBase64Unicode("RQBmAGYAZQB0AHQAbwA=")));
-                    pi.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ad.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
-                    pi.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ad.GetString(StringHelpers.FromBase64Unicode("UwB5AG0AYgBvAGwA")));
-                    pi.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("RABlAGYAYQB1AGwAdABWAGkAcwBpAGIAbABlAA==")));
-                    pi.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(ad.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
-                    functionReturnValue.Add(pi.ID, pi);
+                    var info = new CAspectInfo();
+                    info.ID = (Aspects)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("SQBEAEEAcwBwAGUAYwB0AA==")));
+                    info.Name = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rdr.GetString(StringHelpers.FromBase64Unicode("TgBhAG0AZQA=")));
+                    info.Description = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rdr.GetString(StringHelpers.FromBase64Unicode("RABlAHMAYwByAGkAcAB0AGkAbwBuAA==")));
+                    info.BornTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(rdr.GetNumber(StringHelpers.FromBase64Unicode("QgBvAHIAbgBUAG8AbABsAGUAcgBhAG4AYwBlAA==")));
+                    info.DailyTollerance = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(rdr.GetNumber(StringHelpers.FromBase64Unicode("RABhAGkAbAB5AFQAbwBsAGwAZQByAGEAbgBjAGUA")));
+                    info.Degrees = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetString(StringHelpers.FromBase64Unicode("RABlAGcAcgBlAGUAcwA=")));
+                    info.Power = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(rdr.GetNumber(StringHelpers.FromBase64Unicode("UABvAHcAZQByAA==")));
+                    info.Effetto = (Effetto)Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetString(StringHelpers.FromBase64Unicode("RQBmAGYAZQB0AHQAbwA=")));
+                    info.Colore = Generali.RGB2ARGB(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(rdr.GetNumber(StringHelpers.FromBase64Unicode("QwBvAGwAbwByAGUA"))));
+                    info.Symbol = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rdr.GetString(StringHelpers.FromBase64Unicode("UwB5AG0AYgBvAGwA")));
+                    info.DefaultVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("RABlAGYAYQB1AGwAdABWAGkAcwBpAGIAbABlAA==")));
+                    info.intVisible = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(rdr.GetNumber(StringHelpers.FromBase64Unicode("VgBpAHMAaQBiAGwAZQA=")));
+                    functionReturnValue.Add(info.ID, info);
                 }
             }
             finally
             {
-                ad.Close();
+                rdr.Close();
             }
 
             return functionReturnValue;
